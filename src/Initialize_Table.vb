@@ -350,4 +350,48 @@ Partial Module Initialize_Table
 
     End Sub
 
+    ''' <summary>
+    ''' Seeds the ingredients that the sample recipes name, with their fixed ids. Composition is per
+    ''' 100 of ingredient: sugar, fat, slng, fat_from_milk and other_solid add up to solid_total, the
+    ''' rest is humidity; unit_cost is per kg.
+    ''' </summary>
+    Private Sub Initialize_ms_ingredient()
+        strSQL = "INSERT INTO ms_ingredient (ingredient_id, ingredient_name, group_id, sugar, fat, slng, fat_from_milk, other_solid, solid_total, humidity, pac, fdr_pod, unit_cost, notice, last_update, user_code, last_user)" _
+              & " VALUES (1, 'Destrosio', 1, 92, 0, 0, 0, 0, 92, 8, 175, 65, 1.80, '', CONVERT(DATETIME, '2009-09-23 00:00:00', 102), '', '')"
+        Execute_Non_Query(strSQL)
+        strSQL = "INSERT INTO ms_ingredient (ingredient_id, ingredient_name, group_id, sugar, fat, slng, fat_from_milk, other_solid, solid_total, humidity, pac, fdr_pod, unit_cost, notice, last_update, user_code, last_user)" _
+              & " VALUES (2, 'Glucosio Atomizzato DE 38', 1, 95, 0, 0, 0, 0, 95, 5, 45, 23, 1.60, '', CONVERT(DATETIME, '2009-09-23 00:00:00', 102), '', '')"
+        Execute_Non_Query(strSQL)
+        strSQL = "INSERT INTO ms_ingredient (ingredient_id, ingredient_name, group_id, sugar, fat, slng, fat_from_milk, other_solid, solid_total, humidity, pac, fdr_pod, unit_cost, notice, last_update, user_code, last_user)" _
+              & " VALUES (3, 'Latte Intero', 5, 0, 3.6, 8.9, 0, 0, 12.5, 87.5, 4.8, 0.8, 1.10, '', CONVERT(DATETIME, '2009-09-23 00:00:00', 102), '', '')"
+        Execute_Non_Query(strSQL)
+        strSQL = "INSERT INTO ms_ingredient (ingredient_id, ingredient_name, group_id, sugar, fat, slng, fat_from_milk, other_solid, solid_total, humidity, pac, fdr_pod, unit_cost, notice, last_update, user_code, last_user)" _
+              & " VALUES (127, 'Tuorlo d''Uovo', 5, 0, 30, 0, 0, 20, 50, 50, 0, 0, 6.00, '', CONVERT(DATETIME, '2009-09-23 00:00:00', 102), '', '')"
+        Execute_Non_Query(strSQL)
+        strSQL = "INSERT INTO ms_ingredient (ingredient_id, ingredient_name, group_id, sugar, fat, slng, fat_from_milk, other_solid, solid_total, humidity, pac, fdr_pod, unit_cost, notice, last_update, user_code, last_user)" _
+              & " VALUES (129, 'Panna 35%', 5, 0, 35, 5.8, 0, 0, 40.8, 59.2, 3.1, 0.5, 4.00, '', CONVERT(DATETIME, '2009-09-23 00:00:00', 102), '', '')"
+        Execute_Non_Query(strSQL)
+        strSQL = "INSERT INTO ms_ingredient (ingredient_id, ingredient_name, group_id, sugar, fat, slng, fat_from_milk, other_solid, solid_total, humidity, pac, fdr_pod, unit_cost, notice, last_update, user_code, last_user)" _
+              & " VALUES (138, 'Latte Intero in Polvere', 5, 0, 26, 70, 0, 0, 96, 4, 38, 6, 5.50, '', CONVERT(DATETIME, '2009-09-23 00:00:00', 102), '', '')"
+        Execute_Non_Query(strSQL)
+        strSQL = "INSERT INTO ms_ingredient (ingredient_id, ingredient_name, group_id, sugar, fat, slng, fat_from_milk, other_solid, solid_total, humidity, pac, fdr_pod, unit_cost, notice, last_update, user_code, last_user)" _
+              & " VALUES (174, 'Cacao in Polvere 22-24', 2, 0, 22, 0, 0, 73, 95, 5, 0, 0, 9.00, '', CONVERT(DATETIME, '2009-09-23 00:00:00', 102), '', '')"
+        Execute_Non_Query(strSQL)
+        strSQL = "INSERT INTO ms_ingredient (ingredient_id, ingredient_name, group_id, sugar, fat, slng, fat_from_milk, other_solid, solid_total, humidity, pac, fdr_pod, unit_cost, notice, last_update, user_code, last_user)" _
+              & " VALUES (391, 'Neutro Stabilizzante', 3, 0, 0, 0, 0, 100, 100, 0, 0, 0, 15.00, '', CONVERT(DATETIME, '2009-09-23 00:00:00', 102), '', '')"
+        Execute_Non_Query(strSQL)
+        strSQL = "INSERT INTO ms_ingredient (ingredient_id, ingredient_name, group_id, sugar, fat, slng, fat_from_milk, other_solid, solid_total, humidity, pac, fdr_pod, unit_cost, notice, last_update, user_code, last_user)" _
+              & " VALUES (405, 'Yogurt in Polvere', 5, 0, 1, 92, 0, 0, 93, 7, 48, 8, 7.00, '', CONVERT(DATETIME, '2009-09-23 00:00:00', 102), '', '')"
+        Execute_Non_Query(strSQL)
+        strSQL = "INSERT INTO ms_ingredient (ingredient_id, ingredient_name, group_id, sugar, fat, slng, fat_from_milk, other_solid, solid_total, humidity, pac, fdr_pod, unit_cost, notice, last_update, user_code, last_user)" _
+              & " VALUES (801, 'Cioccolato Fondente 70%', 2, 30, 40, 0, 0, 29, 99, 1, 30, 30, 11.00, '', CONVERT(DATETIME, '2009-09-23 00:00:00', 102), '', '')"
+        Execute_Non_Query(strSQL)
+        strSQL = "INSERT INTO ms_ingredient (ingredient_id, ingredient_name, group_id, sugar, fat, slng, fat_from_milk, other_solid, solid_total, humidity, pac, fdr_pod, unit_cost, notice, last_update, user_code, last_user)" _
+              & " VALUES (812, 'Latte Magro in Polvere', 5, 0, 1, 96, 0, 0, 97, 3, 52, 8, 3.50, '', CONVERT(DATETIME, '2009-09-23 00:00:00', 102), '', '')"
+        Execute_Non_Query(strSQL)
+        strSQL = "INSERT INTO ms_ingredient (ingredient_id, ingredient_name, group_id, sugar, fat, slng, fat_from_milk, other_solid, solid_total, humidity, pac, fdr_pod, unit_cost, notice, last_update, user_code, last_user)" _
+              & " VALUES (818, 'Saccarosio', 1, 100, 0, 0, 0, 0, 100, 0, 100, 100, 1.20, '', CONVERT(DATETIME, '2009-09-23 00:00:00', 102), '', '')"
+        Execute_Non_Query(strSQL)
+    End Sub
+
 End Module

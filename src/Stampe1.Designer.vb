@@ -191,6 +191,7 @@ Partial Class Stampe1
         Me.HapusToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.H), System.Windows.Forms.Keys)
         Me.HapusToolStripMenuItem.Size = New System.Drawing.Size(156, 22)
         Me.HapusToolStripMenuItem.Text = "&Hapus"
+        Me.HapusToolStripMenuItem.Visible = False
         '
         'ToolStripMenuItem1
         '
@@ -217,6 +218,7 @@ Partial Class Stampe1
         Me.KonfirmasiHapusToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F4
         Me.KonfirmasiHapusToolStripMenuItem.Size = New System.Drawing.Size(187, 22)
         Me.KonfirmasiHapusToolStripMenuItem.Text = "&Konfirmasi Hapus"
+        Me.KonfirmasiHapusToolStripMenuItem.Visible = False
         '
         'RefreshToolStripMenuItem
         '
@@ -438,7 +440,7 @@ Partial Class Stampe1
         'Mnu
         '
         Me.Mnu.BackColor = System.Drawing.SystemColors.InactiveCaption
-        Me.Mnu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem1})
+        Me.Mnu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.LihatToolStripMenuItem, Me.FileToolStripMenuItem1})
         Me.Mnu.Location = New System.Drawing.Point(0, 0)
         Me.Mnu.Name = "Mnu"
         Me.Mnu.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional

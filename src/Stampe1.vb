@@ -29,7 +29,7 @@ Public Class Stampe1
     ''' reloaded only when the editor reports success. bSuccess is read before Dispose, so the next
     ''' use of the default instance starts fresh.
     ''' </summary>
-    Private Sub Add(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Add(ByVal sender As Object, ByVal e As EventArgs) Handles TambahBaruToolStripMenuItem.Click
         frmRecipe_New.strRecipe_ID = ""
         frmRecipe_New.bEdit_Data = False
         frmRecipe_New.ShowDialog()
@@ -40,7 +40,7 @@ Public Class Stampe1
     ''' Needs at least one row and bEdit True. The id is read from the hidden recipe_id column, so
     ''' that column must stay in the grid even while invisible.
     ''' </summary>
-    Private Sub Edit(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Edit(ByVal sender As Object, ByVal e As EventArgs) Handles UbahToolStripMenuItem.Click
         '--
         If Grid.RowCount > 0 And Me.bEdit = True Then
             frmRecipe_New.strRecipe_ID = Grid.Item("recipe_id", Grid.CurrentRow.Index).Value.ToString
@@ -277,7 +277,7 @@ Public Class Stampe1
     End Sub
 
     ''' <summary>
-    ''' Needs a current row. The dialog's bSuccess is read before Dispose, which resets the default
+    ''' Needs a current row. The dialog prints the label itself; Dispose resets the default
     ''' instance for the next call.
     ''' </summary>
     Private Sub mnuPrint_Label_Click(sender As Object, e As EventArgs) Handles mnuPrint_Label.Click
@@ -286,15 +286,6 @@ Public Class Stampe1
             frmPrint_Label.strRecipe_ID = Grid.Item("recipe_id", Grid.CurrentRow.Index).Value.ToString
             frmPrint_Label.bRecipe_Soft = False
             frmPrint_Label.ShowDialog()
-            If frmPrint_Label.bSuccess = True Then
-                Dim strTemp As String, ReportName As String
-                '--
-                strTemp = ""
-
-                ReportName = Application.StartupPath & "\reports\recipe_label.xml"
-                rs = mGeneral.Get_DataSource(strTemp)
-                Call mGeneral.ShowReport(ReportName, rs)
-            End If
             frmPrint_Label.Dispose()
         End If
     End Sub
@@ -397,10 +388,10 @@ Public Class Stampe1
         End If
         Call Fill_Grid()
     End Sub
-    Private Sub mnuRefresh_Click(sender As Object, e As EventArgs)
+    Private Sub mnuRefresh_Click(sender As Object, e As EventArgs) Handles RefreshToolStripMenuItem.Click
         Me.Fill_Grid()
     End Sub
-    Private Sub mnuExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click, mnuExit.Click
+    Private Sub mnuExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click, mnuExit.Click, KeluarToolStripMenuItem.Click
         Me.Close()
     End Sub
     ''' <summary>

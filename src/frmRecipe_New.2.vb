@@ -25,7 +25,7 @@ Partial Public Class frmRecipe_New
     Public WithEvents lblFreeWater As System.Windows.Forms.Label
     Public WithEvents Label11 As System.Windows.Forms.Label
 
-    Private Sub frmRecipe_New_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmRecipe_New_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Text = Application.ProductName & " - Recipe Balance"
 
@@ -142,14 +142,14 @@ Partial Public Class frmRecipe_New
     ''' Totals change only when a qty cell passes validation. Edits to other columns leave them as
     ''' they are.
     ''' </summary>
-    Private Sub Grid_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub Grid_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Grid.CellValidated
         Select Case Grid.Columns(e.ColumnIndex).Name
             Case "qty"
                 Count_Total()
         End Select
     End Sub
 
-    Private Sub btnAdd_Ingredient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAdd_Ingredient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd_Ingredient.Click
 
         ' The dialog is told which form opened it through FrmCaller.
         frmAdd_Ingredient.FrmCaller = 1
@@ -167,7 +167,7 @@ Partial Public Class frmRecipe_New
 
     End Sub
 
-    Private Sub btnDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         ' Grid and Grid2 hold one row per ingredient at the same index, so a deletion must remove
         ' the same index from both. CurrentRow is Nothing when no row is current, and Index then
         ' throws.

@@ -470,8 +470,8 @@ Partial Public Class frmRecipe_New
         Commit_Transaction()
         bSuccess = True
 
-        ' Hands the saved id back to frmRecipe.
-        frmRecipe.strID = strRecipe_ID
+        ' Hands the saved id back to the recipe list.
+        Stampe1.strID = strRecipe_ID
 
         Return True
 
@@ -485,12 +485,12 @@ err_handler:
     ''' The recalculate column changes only here, after copying the target into
     ''' txtTotal_Recalculate.
     ''' </summary>
-    Private Sub btnRecalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRecalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRecalculate.Click
         txtTotal_Recalculate.CurValue = txtRecalculate.CurValue
         Count_Total()
     End Sub
 
-    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         ' The form closes only on a successful save and otherwise stays open with its data.
         If Save_Data() = False Then Exit Sub
 

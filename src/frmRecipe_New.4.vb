@@ -27,7 +27,7 @@ Partial Public Class frmRecipe_New
     Public WithEvents lblFDR_POD As System.Windows.Forms.Label
     Public WithEvents lblTemperature_Display As System.Windows.Forms.Label
 
-    Private Sub btnSave_Add_New_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSave_Add_New_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave_Add_New.Click
 
         ' A failed save leaves every field untouched, so the user can correct the entry and try
         ' again.
@@ -37,7 +37,7 @@ Partial Public Class frmRecipe_New
 
         ' The recipe list is refreshed before the form is cleared, so the just-saved record
         ' appears in it.
-        frmRecipe.Fill_Grid()
+        Stampe1.Fill_Grid()
 
         ' The edit flag and the record ID are cleared together, so the form no longer points at
         ' the saved recipe.
@@ -121,7 +121,7 @@ Partial Public Class frmRecipe_New
     ''' <summary>
     ''' Closes without saving, so unsaved grid rows and notes are discarded.
     ''' </summary>
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Me.Close()
     End Sub
 

@@ -519,8 +519,8 @@ Public Class frmRecipe_Soft_New
         Commit_Transaction()
 
         bSuccess = True
-        ' Passes the saved id back to frmRecipe.
-        frmRecipe.strID = strRecipe_ID
+        ' Passes the saved id back to the soft recipe list.
+        frmRecipe_Soft.strID = strRecipe_ID
 
         Return True
 Cancel_Save:

@@ -67,7 +67,7 @@ Module mGeneral
 
     End Function
 
-    Private Function Get_DataSource_Param(ByVal strSQL As String, ByVal ParamArray aValues() As Object) As DataTable
+    Public Function Get_DataSource_Param(ByVal strSQL As String, ByVal ParamArray aValues() As Object) As DataTable
 
         Dim lParams As New List(Of Object)
         Try

@@ -1,0 +1,113 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmUser_New
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.txtUser_Code = New System.Windows.Forms.TextBox()
+        Me.txtPassword = New System.Windows.Forms.TextBox()
+        Me.chkAdmin = New System.Windows.Forms.CheckBox()
+        Me.btnSave = New System.Windows.Forms.Button()
+        Me.btnCancel = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(12, 15)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Text = "User Code"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(12, 41)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Text = "Password"
+        '
+        'txtUser_Code
+        '
+        Me.txtUser_Code.Location = New System.Drawing.Point(90, 12)
+        Me.txtUser_Code.MaxLength = 50
+        Me.txtUser_Code.Name = "txtUser_Code"
+        Me.txtUser_Code.Size = New System.Drawing.Size(160, 20)
+        Me.txtUser_Code.TabIndex = 0
+        '
+        'txtPassword
+        '
+        Me.txtPassword.Location = New System.Drawing.Point(90, 38)
+        Me.txtPassword.MaxLength = 50
+        Me.txtPassword.Name = "txtPassword"
+        Me.txtPassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+        Me.txtPassword.Size = New System.Drawing.Size(160, 20)
+        Me.txtPassword.TabIndex = 1
+        '
+        'chkAdmin
+        '
+        Me.chkAdmin.AutoSize = True
+        Me.chkAdmin.Location = New System.Drawing.Point(90, 64)
+        Me.chkAdmin.Name = "chkAdmin"
+        Me.chkAdmin.TabIndex = 2
+        Me.chkAdmin.Text = "Administrator"
+        '
+        'btnSave
+        '
+        Me.btnSave.Location = New System.Drawing.Point(94, 94)
+        Me.btnSave.Name = "btnSave"
+        Me.btnSave.Size = New System.Drawing.Size(75, 23)
+        Me.btnSave.TabIndex = 3
+        Me.btnSave.Text = "&Save"
+        '
+        'btnCancel
+        '
+        Me.btnCancel.Location = New System.Drawing.Point(175, 94)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(75, 23)
+        Me.btnCancel.TabIndex = 4
+        Me.btnCancel.Text = "&Cancel"
+        '
+        'frmUser_New
+        '
+        Me.AcceptButton = Me.btnSave
+        Me.CancelButton = Me.btnCancel
+        Me.ClientSize = New System.Drawing.Size(264, 130)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.txtUser_Code)
+        Me.Controls.Add(Me.txtPassword)
+        Me.Controls.Add(Me.chkAdmin)
+        Me.Controls.Add(Me.btnSave)
+        Me.Controls.Add(Me.btnCancel)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmUser_New"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "User"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txtUser_Code As System.Windows.Forms.TextBox
+    Friend WithEvents txtPassword As System.Windows.Forms.TextBox
+    Friend WithEvents chkAdmin As System.Windows.Forms.CheckBox
+    Friend WithEvents btnSave As System.Windows.Forms.Button
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+End Class
