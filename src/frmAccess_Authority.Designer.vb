@@ -188,7 +188,7 @@ Partial Class frmAccess_Authority
         DataGridViewCellStyle4.NullValue = False
         Me.bread.DefaultCellStyle = DataGridViewCellStyle4
         Me.bread.FalseValue = "0"
-        Me.bread.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.bread.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.bread.HeaderText = "Read"
         Me.bread.IndeterminateValue = "0"
         Me.bread.Name = "bread"
@@ -204,7 +204,7 @@ Partial Class frmAccess_Authority
         DataGridViewCellStyle5.NullValue = False
         Me.badd.DefaultCellStyle = DataGridViewCellStyle5
         Me.badd.FalseValue = "0"
-        Me.badd.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.badd.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.badd.HeaderText = "Add"
         Me.badd.IndeterminateValue = "0"
         Me.badd.Name = "badd"
@@ -223,7 +223,7 @@ Partial Class frmAccess_Authority
         DataGridViewCellStyle6.NullValue = False
         Me.bedit.DefaultCellStyle = DataGridViewCellStyle6
         Me.bedit.FalseValue = "0"
-        Me.bedit.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.bedit.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.bedit.HeaderText = "Edit"
         Me.bedit.IndeterminateValue = "0"
         Me.bedit.Name = "bedit"
@@ -242,7 +242,7 @@ Partial Class frmAccess_Authority
         DataGridViewCellStyle9.NullValue = False
         Me.bdelete.DefaultCellStyle = DataGridViewCellStyle9
         Me.bdelete.FalseValue = "0"
-        Me.bdelete.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.bdelete.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.bdelete.HeaderText = "Delete"
         Me.bdelete.IndeterminateValue = "0"
         Me.bdelete.Name = "bdelete"

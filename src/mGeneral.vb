@@ -274,7 +274,7 @@ Module mGeneral
 
         If Grid.CurrentRow.Index < Grid.RowCount - 1 Then
             ' Selects column 1 of the next row. The guard keeps the selection on the last row.
-            Grid.CurrentCell = Grid(1, Grid.Rows.GetNextRow(Grid.CurrentRow.Index, DataGridViewElementStates.None))
+            Grid.CurrentCell = Grid(1, Grid.Rows.GetNextRow(Grid.CurrentRow.Index, DataGridViewElementStates.Visible))
         End If
 
     End Sub
@@ -282,7 +282,7 @@ Module mGeneral
     Public Sub Move_Previous(ByVal Grid As DataGridView)
 
         If Grid.CurrentRow.Index > 0 Then
-            Grid.CurrentCell = Grid(1, Grid.Rows.GetPreviousRow(Grid.CurrentRow.Index, DataGridViewElementStates.None))
+            Grid.CurrentCell = Grid(1, Grid.Rows.GetPreviousRow(Grid.CurrentRow.Index, DataGridViewElementStates.Visible))
         End If
 
     End Sub
@@ -294,7 +294,7 @@ Module mGeneral
         For i = 0 To Grid.RowCount - 1
             If Grid(ColName, i).Value.ToString = strID Then
                 ' Searching onward from i - 1 returns row i itself, including when i is 0.
-                Grid.CurrentCell = Grid(1, Grid.Rows.GetNextRow(i - 1, DataGridViewElementStates.None))
+                Grid.CurrentCell = Grid(1, Grid.Rows.GetNextRow(i - 1, DataGridViewElementStates.Visible))
                 Exit Sub
             End If
         Next

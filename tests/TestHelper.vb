@@ -10,6 +10,9 @@ Module TestHelper
 
     ''' <summary>Opens a new database file in a folder of its own, seeded and with its settings read, as admin.</summary>
     Sub Open_Fresh_Database()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            f.Dispose()
+        Next
         If Create_Data.cn IsNot Nothing Then Create_Data.cn.Close()
         sDBPath = IO.Path.Combine(IO.Path.GetTempPath(), "ixvotia-" & Guid.NewGuid.ToString("N"))
         IO.Directory.CreateDirectory(sDBPath)
@@ -49,6 +52,13 @@ Module TestHelper
     Private Function Message_Box() As Form
         Return Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType.Name = "MessageBoxForm")
     End Function
+
+    ''' <summary>The program's default form instances (My.Forms) of this thread.</summary>
+    ReadOnly Property Forms As IXVOTIA.My.MyProject.MyForms
+        Get
+            Return IXVOTIA.My.MyProject.Forms
+        End Get
+    End Property
 
     ''' <summary>The rows that a query returns now.</summary>
     Function Rows(ByVal strSQL As String) As DataRowCollection
