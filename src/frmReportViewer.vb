@@ -181,6 +181,8 @@ Public Class frmReportViewer
                     ' The template paper size is applied again for the printer chosen in the
                     ' dialog.
                     .DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize(PaperName, PaperWidth, PaperHeight)
+                    ' The preview leaves its own controller on the document; printing goes to the printer.
+                    .PrintController = New StandardPrintController
                     .Print()
                 End With
 
@@ -322,8 +324,9 @@ Public Class frmReportViewer
         oDoc.DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize(PaperName, PaperWidth, PaperHeight)
         oDoc.DefaultPageSettings.Landscape = Landscape
 
-        'Create Graphics Device Context for Measure String
-        g = oDoc.PrinterSettings.CreateMeasurementGraphics
+        'Create Graphics Device Context for Measure String, in hundredths of an inch as the pages are drawn
+        g = Graphics.FromImage(New Bitmap(1, 1))
+        g.PageUnit = GraphicsUnit.Inch : g.PageScale = 0.01F
         g.TextRenderingHint = System.Drawing.Text.TextRenderingHint.SystemDefault
         g.SmoothingMode = SmoothingMode.None
         g.InterpolationMode = InterpolationMode.NearestNeighbor

@@ -34,6 +34,7 @@ Module mGeneral
         sQty_Format = "#,##0"
         sQty2_Format = "#,##0.00"
         sPercent_Format = "0.00%"
+        strKoma = Application.CurrentCulture.NumberFormat.NumberDecimalSeparator
 
     End Sub
 
