@@ -266,6 +266,8 @@ Public Class frmReportViewer
         ' strFormat is shared by measuring and drawing. Trimming and the last alignment applied
         ' carry over to every later label that does not set its own.
         strFormat.Trimming = StringTrimming.Word
+        ' Text is not clipped to its box: Mono's printer drops clipped text whole.
+        strFormat.FormatFlags = StringFormatFlags.NoClip
 
         'Urungkan Inisialisasi Page Of Page
         bUse_Page_Of_Page = False

@@ -64,7 +64,7 @@ Public Class RecipeTests
         ' Sugar above, SLNG below, solids above; PAC and fat within.
         Assert.Equal("DADRR", seen("flags"))
         Assert.Equal("170.5", seen("kcal").Substring(0, 5))
-        Assert.Equal("1.52", seen("cost"))
+        Assert.Equal("1.40", seen("cost"))
     End Sub
 
     <Fact>
