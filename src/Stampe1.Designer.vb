@@ -44,6 +44,7 @@ Partial Class Stampe1
         Me.LihatToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KonfirmasiHapusToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RefreshToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuUser_Information = New System.Windows.Forms.ToolStripMenuItem()
         Me.txtName = New System.Windows.Forms.TextBox()
         Me.Grid = New System.Windows.Forms.DataGridView()
         Me.recipe_id = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -207,7 +208,7 @@ Partial Class Stampe1
         '
         'LihatToolStripMenuItem
         '
-        Me.LihatToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KonfirmasiHapusToolStripMenuItem, Me.RefreshToolStripMenuItem})
+        Me.LihatToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KonfirmasiHapusToolStripMenuItem, Me.RefreshToolStripMenuItem, Me.mnuUser_Information})
         Me.LihatToolStripMenuItem.Name = "LihatToolStripMenuItem"
         Me.LihatToolStripMenuItem.Size = New System.Drawing.Size(42, 20)
         Me.LihatToolStripMenuItem.Text = "&Lihat"
@@ -226,6 +227,13 @@ Partial Class Stampe1
         Me.RefreshToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F5
         Me.RefreshToolStripMenuItem.Size = New System.Drawing.Size(187, 22)
         Me.RefreshToolStripMenuItem.Text = "Refresh"
+        '
+        'mnuUser_Information
+        '
+        Me.mnuUser_Information.Name = "mnuUser_Information"
+        Me.mnuUser_Information.ShortcutKeys = System.Windows.Forms.Keys.F2
+        Me.mnuUser_Information.Size = New System.Drawing.Size(187, 22)
+        Me.mnuUser_Information.Text = "User Information"
         '
         'txtName
         '
@@ -514,6 +522,7 @@ Partial Class Stampe1
     Friend WithEvents LihatToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents KonfirmasiHapusToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents RefreshToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents mnuUser_Information As ToolStripMenuItem
     Friend WithEvents txtName As TextBox
     Friend WithEvents Grid As DataGridView
     Friend WithEvents FileToolStripMenuItem1 As ToolStripMenuItem

@@ -398,7 +398,7 @@ Public Class Stampe1
     ''' Reads the hidden user_code, last_user and last_update columns, so they must stay in the grid
     ''' for this to find them.
     ''' </summary>
-    Private Sub mnuUser_Information_Click(sender As Object, e As EventArgs)
+    Private Sub mnuUser_Information_Click(sender As Object, e As EventArgs) Handles mnuUser_Information.Click
         '--
         If Grid.RowCount > 0 Then
             MsgBox("Creata da       : " & Grid.Item("user_code", Grid.CurrentRow.Index).Value.ToString & vbCrLf &

@@ -208,7 +208,6 @@ Partial Class frmAccess_Authority
         Me.badd.HeaderText = "Add"
         Me.badd.IndeterminateValue = "0"
         Me.badd.Name = "badd"
-        Me.badd.ReadOnly = True
         Me.badd.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.badd.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
         Me.badd.TrueValue = "1"
@@ -227,7 +226,6 @@ Partial Class frmAccess_Authority
         Me.bedit.HeaderText = "Edit"
         Me.bedit.IndeterminateValue = "0"
         Me.bedit.Name = "bedit"
-        Me.bedit.ReadOnly = True
         Me.bedit.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.bedit.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
         Me.bedit.TrueValue = "1"
@@ -246,7 +244,6 @@ Partial Class frmAccess_Authority
         Me.bdelete.HeaderText = "Delete"
         Me.bdelete.IndeterminateValue = "0"
         Me.bdelete.Name = "bdelete"
-        Me.bdelete.ReadOnly = True
         Me.bdelete.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.bdelete.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
         Me.bdelete.TrueValue = "1"

@@ -95,6 +95,7 @@ Partial Class frmPrint_Label
         Me.optLeft.Checked = True
         Me.optLeft.Location = New System.Drawing.Point(110, 118)
         Me.optLeft.Name = "optLeft"
+        Me.optLeft.Size = New System.Drawing.Size(62, 17)
         Me.optLeft.TabIndex = 4
         Me.optLeft.Text = "Sinistra"
         '

@@ -139,10 +139,10 @@ Partial Public Class frmRecipe_New
     End Sub
 
     ''' <summary>
-    ''' Totals change only when a qty cell passes validation. Edits to other columns leave them as
-    ''' they are.
+    ''' Totals change only when a qty cell passes validation or its edit ends, once the new value is
+    ''' in the cell. Edits to other columns leave them as they are.
     ''' </summary>
-    Private Sub Grid_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Grid.CellValidated
+    Private Sub Grid_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Grid.CellValidated, Grid.CellEndEdit
         Select Case Grid.Columns(e.ColumnIndex).Name
             Case "qty"
                 Count_Total()

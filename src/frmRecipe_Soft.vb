@@ -25,8 +25,9 @@ Public Class frmRecipe_Soft
         End If
     End Sub
 
+    ''' <summary>A filter compares with @p0, the typed name followed by %.</summary>
     Friend Sub Fill_Grid()
-        Grid.DataSource = Get_DataSource(strSQL & strFilter & strOrder)
+        Grid.DataSource = Get_DataSource_Param(strSQL & strFilter & strOrder, txtName.Text & "%")
         If strID <> "" Then Search_Grid(Grid, "recipe_id", strID)
     End Sub
 
@@ -54,7 +55,7 @@ Public Class frmRecipe_Soft
     End Sub
 
     Private Sub txtName_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtName.TextChanged
-        strFilter = " WHERE recipe_name LIKE '" & Replace(txtName.Text, "'", "''") & "%'"
+        strFilter = " WHERE recipe_name LIKE @p0"
         Fill_Grid()
     End Sub
 

@@ -114,9 +114,10 @@ Public Class frmRecipe_Soft_New
     End Sub
 
     ''' <summary>
-    ''' Only qty edits trigger a recount. The other grid columns are derived or read-only.
+    ''' Only qty edits trigger a recount, when the cell is validated and again when its edit ends with
+    ''' the new value stored. The other grid columns are derived or read-only.
     ''' </summary>
-    Private Sub Grid_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Grid.CellValidated
+    Private Sub Grid_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Grid.CellValidated, Grid.CellEndEdit
         Select Case Grid.Columns(e.ColumnIndex).Name
             Case Is = "qty"
                 Count_Total()

@@ -216,7 +216,8 @@ Namespace System.Data.SqlServerCe
         ''' <summary>
         ''' SQL Server Compact's dialect as the program writes it, in SQLite's. String literals are
         ''' left as they are; outside them N'...' loses its N, TOP(n) becomes a closing LIMIT n,
-        ''' "int IDENTITY(a,b)" becomes SQLite's INTEGER key, and a division is made decimal.
+        ''' "int IDENTITY(a,b) PRIMARY KEY" becomes SQLite's AUTOINCREMENT key, which like SQL Server
+        ''' Compact never hands out a deleted row's value again, and a division is made decimal.
         ''' </summary>
         Public Shared Function Translate(ByVal sql As String) As String
             sql = Regex.Replace(sql, "CONVERT\s*\(\s*DATETIME\s*,\s*('[^']*')\s*,\s*\d+\s*\)", "$1", RegexOptions.IgnoreCase)
@@ -229,7 +230,7 @@ Namespace System.Data.SqlServerCe
                                                                      sLimit = " LIMIT " & m.Groups(1).Value
                                                                      Return ""
                                                                  End Function, RegexOptions.IgnoreCase)
-                s = Regex.Replace(s, "\bint\s+IDENTITY\s*\(\s*\d+\s*,\s*\d+\s*\)", "INTEGER", RegexOptions.IgnoreCase)
+                s = Regex.Replace(s, "\bint\s+IDENTITY\s*\(\s*\d+\s*,\s*\d+\s*\)\s+PRIMARY\s+KEY", "INTEGER PRIMARY KEY AUTOINCREMENT", RegexOptions.IgnoreCase)
                 parts(i) = s.Replace("/", " * 1.0 /")
             Next
             Return String.Concat(parts) & sLimit

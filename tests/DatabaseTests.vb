@@ -51,7 +51,7 @@ Public Class DatabaseTests
         Dim f As New frmPercentage_Soft_New
         f.Show()
         Assert.Equal(39, f.Grid.Rows.Count)
-        f.Grid("max_sugar", 3).Value = 21.5D
+        Type_In_Cell(f.Grid, "max_sugar", 3, "21.5")
         f.txtMax_PAC.CurValue = 26D
         f.btnSave.PerformClick()
         Assert.True(f.bSuccess)

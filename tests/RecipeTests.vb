@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>The milk/water recipes (Stampe1, frmRecipe_New, frmAdd_Ingredient) and the soft-ice ones (frmRecipe_Soft, frmRecipe_Soft_New).</summary>
 Public Class RecipeTests
 
@@ -25,11 +23,6 @@ Public Class RecipeTests
 
     Private Sub Run_In_Recipe(ByVal act As Action(Of frmRecipe_New))
         When_Ready(Function() Forms.frmRecipe_New.Visible, Sub() act(Forms.frmRecipe_New))
-    End Sub
-
-    Private Sub Validate_Cell(ByVal g As DataGridView, ByVal sColumn As String, ByVal iRow As Integer, ByVal value As Object)
-        g(sColumn, iRow).Value = value
-        GetType(DataGridView).GetMethod("OnCellValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(g.Columns(sColumn).Index, iRow)})
     End Sub
 
     Private Function Stored_Lines(ByVal sTable As String, ByVal sName As String) As String()
@@ -72,7 +65,7 @@ Public Class RecipeTests
         Dim f = Open_Recipes()
         Dim seen As New Dictionary(Of String, String)
         Open_Recipe(f, "Base Bianca", Sub(r)
-                                          Validate_Cell(r.Grid, "qty", 2, 1510D)
+                                          Type_In_Cell(r.Grid, "qty", 2, "1510")
                                           seen("qty") = r.txtTotal_Qty.CurValue.ToString("0")
                                           r.txtRecalculate.CurValue = 4000
                                           r.btnRecalculate.PerformClick()
@@ -118,11 +111,11 @@ Public Class RecipeTests
                                          a.cboGroup.SelectedIndex = 1
                                          seen("group") = a.Grid.RowCount.ToString
                                          a.TextBox1.Text = "Sacc"
-                                         a.Grid("selected", 0).Value = True
-                                         a.btnAdd_to_Recipe.PerformClick()
+                                         Click_Cell(a.Grid, "selected", 0)
+                                         Click(a.btnAdd_to_Recipe)
                                      End Sub)
                           r.btnAdd_Ingredient.PerformClick()
-                          Validate_Cell(r.Grid, "qty", 0, 300D)
+                          Type_In_Cell(r.Grid, "qty", 0, "300")
                           r.txtRecipe_Name.Text = "Sciroppo"
                           r.btnSave_Add_New.PerformClick()
                           seen("cleared") = r.txtRecipe_Name.Text & r.Grid.RowCount.ToString
@@ -133,6 +126,30 @@ Public Class RecipeTests
         Assert.Equal("0", seen("cleared"))
         Assert.Equal({"818:300"}, Stored_Lines("tr_recipe", "Sciroppo"))
         Assert.Equal(3, f.Grid.RowCount)
+    End Sub
+
+    <Fact>
+    Public Sub User_Information_Of_The_View_Menu_Names_Creator_Last_Changer_And_Date()
+        Execute_Non_Query("UPDATE tr_recipe_h SET user_code = 'mario', last_user = 'admin', last_update = '2026-12-15 10:30:00' WHERE recipe_name = 'Cioccolato'")
+        Dim f = Open_Recipes()
+        f.Grid.CurrentCell = f.Grid("recipe_name", 1)
+        Dim message = Answer_MsgBox(DialogResult.OK)
+        f.LihatToolStripMenuItem.DropDownItems("mnuUser_Information").PerformClick()
+        Assert.Matches("Creata da\s+: mario\s+Modificata da\s+: admin\s+Last Update : 15-Dec-2026 10:30", message())
+    End Sub
+
+    <Fact>
+    Public Sub Soft_List_Shows_The_Names_That_Begin_With_What_Is_Typed_A_Quote_Included()
+        Execute_Non_Query("INSERT INTO tr_recipe_soft_h (recipe_name, last_update) VALUES ('L''uva', '2026-12-15 10:30:00')")
+        Dim f As frmRecipe_Soft = Forms.frmRecipe_Soft
+        f.Show()
+        Assert.Equal(2, f.Grid.RowCount)
+        f.txtName.Text = "L'"
+        Assert.Equal("L'uva", f.Grid("recipe_name", 0).Value)
+        Assert.Equal(1, f.Grid.RowCount)
+        f.txtName.Text = "Yog"
+        Assert.Equal("Yogurt Soft", f.Grid("recipe_name", 0).Value)
+        Assert.Equal(1, f.Grid.RowCount)
     End Sub
 
     <Fact>
@@ -148,6 +165,9 @@ Public Class RecipeTests
                        seen("rows") = r.Grid.RowCount.ToString
                        seen("range") = r.lblMin_Sugar.Text & "-" & r.lblMax_Sugar.Text & " " & r.lblMin_PAC.Text & "-" & r.lblMax_PAC.Text
                        seen("flags") = r.lblAD_Sugar.Text & r.lblAD_PAC.Text
+                       seen("qty") = r.txtTotal_Qty.CurValue.ToString("0")
+                       Type_In_Cell(r.Grid, "qty", 0, (CDec(r.Grid("qty", 0).Value) + 100).ToString)
+                       seen("recounted") = r.txtTotal_Qty.CurValue.ToString("0")
                        r.txtRecipe_Name.Text = "Yogurt Soft 2"
                        r.btnSave_As.PerformClick()
                    End Sub)
@@ -156,7 +176,9 @@ Public Class RecipeTests
         Assert.Equal("5", seen("rows"))
         ' Fat 2.81 rounds up to the ms_range_soft row of mg 3.
         Assert.Equal("15.10-16.90 12.00-25.00", seen("range"))
-        Assert.Equal(Stored_Lines("tr_recipe_soft", "Yogurt Soft"), Stored_Lines("tr_recipe_soft", "Yogurt Soft 2"))
+        Assert.Equal(CInt(seen("qty")) + 100, CInt(seen("recounted")))
+        Assert.Equal(Stored_Lines("tr_recipe_soft", "Yogurt Soft").Skip(1), Stored_Lines("tr_recipe_soft", "Yogurt Soft 2").Skip(1))
+        Assert.Equal(seen("recounted"), CDec(Rows("SELECT total_qty FROM tr_recipe_soft_h WHERE recipe_name = 'Yogurt Soft 2'")(0)(0)).ToString("0"))
         Assert.Equal(2, f.Grid.RowCount)
         Assert.Equal("Yogurt Soft 2", f.Grid("recipe_name", f.Grid.CurrentRow.Index).Value)
     End Sub

@@ -116,6 +116,21 @@ Public Class ReportTests
         Assert.Contains("2027-03-01T00:00:00", t)
         Assert.Contains("Latte Intero, Saccarosio, Glucosio Atomizzato DE 38, Panna 35%, Destrosio, Latte Magro in Polvere", t)
         Assert.Equal(1, iShown)
+        Assert.True(CInt(x.SelectSingleNode("/xdf/p1/t[@v='Base Bianca']/@l").Value) < 827 / 2)
+    End Sub
+
+    <Fact>
+    Public Sub Label_On_The_Right_Stands_Right_Of_The_Middle_Of_The_Page()
+        Dim f = Open_Recipes("Base Bianca")
+        Dim x As XmlDocument = Nothing
+        When_Ready(Function() Forms.frmPrint_Label.Visible,
+                   Sub()
+                       Click(Forms.frmPrint_Label.optRight)
+                       x = Report_Of(Sub() Forms.frmPrint_Label.btnPrint.PerformClick())
+                   End Sub)
+        f.mnuPrint_Label.PerformClick()
+        Assert.Equal(1, x.SelectNodes("/xdf/*[starts-with(name(), 'p')]").Count)
+        Assert.True(CInt(x.SelectSingleNode("/xdf/p1/t[@v='Base Bianca']/@l").Value) > 827 / 2)
     End Sub
 
 End Class

@@ -60,6 +60,35 @@ Module TestHelper
         End Get
     End Property
 
+    ''' <summary>
+    ''' Clicks with the mouse, through the X server as a user does, at a point of control (its middle
+    ''' when none is given), then lets the program take the click and all that it opens.
+    ''' </summary>
+    Sub Click(ByVal c As Control, Optional ByVal p As Drawing.Point? = Nothing)
+        Dim s As Drawing.Point = c.PointToScreen(If(p, New Drawing.Point(c.Width \ 2, c.Height \ 2)))
+        Application.DoEvents()
+        Process.Start("xdotool", "mousemove --sync " & s.X & " " & s.Y & " click 1").WaitForExit()
+        Dim tEnd As Date = Now.AddMilliseconds(300)
+        Do While Now < tEnd
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>Clicks a grid cell in its middle, where a check box or a button stands.</summary>
+    Sub Click_Cell(ByVal g As DataGridView, ByVal sColumn As String, ByVal iRow As Integer)
+        Dim r As Drawing.Rectangle = g.GetCellDisplayRectangle(g.Columns(sColumn).Index, iRow, False)
+        Click(g, New Drawing.Point(r.X + r.Width \ 2, r.Y + r.Height \ 2))
+    End Sub
+
+    ''' <summary>Makes a cell current, types text into its editor and ends the edit, as Enter does.</summary>
+    Sub Type_In_Cell(ByVal g As DataGridView, ByVal sColumn As String, ByVal iRow As Integer, ByVal sText As String)
+        g.CurrentCell = g(sColumn, iRow)
+        g.BeginEdit(True)
+        g.EditingControl.Text = sText
+        g.EndEdit()
+    End Sub
+
     ''' <summary>The rows that a query returns now.</summary>
     Function Rows(ByVal strSQL As String) As DataRowCollection
         Return Get_DataSource(strSQL).Rows

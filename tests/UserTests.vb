@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>Users (frmUser, frmUser_New) and their access rights (frmAccess_Authority, Get_Authority).</summary>
 Public Class UserTests
 
@@ -99,6 +97,19 @@ Public Class UserTests
     End Sub
 
     <Fact>
+    Public Sub A_New_User_Does_Not_Take_The_Id_Of_A_Deleted_One()
+        Execute_Non_Query("INSERT INTO ms_user (user_code, sandi, admin) VALUES ('luigi', 'x', 0)")
+        Dim f = Open_Users()
+        f.Grid.CurrentCell = f.Grid(1, 1)
+        Answer_MsgBox(DialogResult.Yes)
+        f.btnDelete.PerformClick()
+        Fill_User_Dialog("anna", "pw")
+        f.btnNew.PerformClick()
+        Assert.Equal(3L, CLng(Rows("SELECT user_id FROM ms_user WHERE user_code = 'anna'")(0)(0)))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub Saved_Rights_Show_Again_And_Get_Authority_Applies_Them()
         Execute_Non_Query("INSERT INTO ms_user (user_code, sandi, admin) VALUES ('luca', 'x', 0)")
         Dim f = Open_Users()
@@ -106,11 +117,11 @@ Public Class UserTests
         When_Ready(Function() Forms.frmAccess_Authority.Visible,
                    Sub()
                        Dim a = Forms.frmAccess_Authority
-                       a.Grid("bread", 7).Value = True
-                       a.Grid("bedit", 7).Value = True
-                       a.btnOK.PerformClick()
+                       Click_Cell(a.Grid, "bread", 7)
+                       Click_Cell(a.Grid, "bedit", 7)
+                       Click(a.btnOK)
                    End Sub)
-        Click_Cell(f.Grid, 3, 1)
+        Click_Cell(f.Grid, "Access", 1)
         Dim rs = Rows("SELECT module_id, badd, bedit, bdelete FROM tr_access WHERE user_id = 2")
         Assert.Equal(1, rs.Count)
         Assert.Equal(8L, CLng(rs(0)(0)))
@@ -124,7 +135,7 @@ Public Class UserTests
                        bShown = {a.Grid("bread", 7).Value, a.Grid("badd", 7).Value, a.Grid("bedit", 7).Value, a.Grid("bread", 1).Value}
                        a.btnCancel.PerformClick()
                    End Sub)
-        Click_Cell(f.Grid, 3, 1)
+        Click_Cell(f.Grid, "Access", 1)
         Assert.Equal({True, False, True, Nothing}, bShown.Select(Function(v) If(IsNothing(v), Nothing, CType(CBool(v), Object))).ToArray)
         f.Close()
 
@@ -141,10 +152,6 @@ Public Class UserTests
         m.mnuUser.PerformClick()
         Assert.NotNull(message())
         Assert.False(Forms.frmUser.Visible)
-    End Sub
-
-    Private Sub Click_Cell(ByVal g As DataGridView, ByVal iColumn As Integer, ByVal iRow As Integer)
-        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(iColumn, iRow)})
     End Sub
 
 End Class
