@@ -104,6 +104,7 @@ Partial Class frmPrint_Label
         Me.optRight.AutoSize = True
         Me.optRight.Location = New System.Drawing.Point(200, 118)
         Me.optRight.Name = "optRight"
+        Me.optRight.Size = New System.Drawing.Size(55, 17)
         Me.optRight.TabIndex = 5
         Me.optRight.Text = "Destra"
         '

@@ -65,10 +65,14 @@ Module TestHelper
     ''' when none is given), then lets the program take the click and all that it opens.
     ''' </summary>
     Sub Click(ByVal c As Control, Optional ByVal p As Drawing.Point? = Nothing)
+        Pump(100)
         Dim s As Drawing.Point = c.PointToScreen(If(p, New Drawing.Point(c.Width \ 2, c.Height \ 2)))
-        Application.DoEvents()
         Process.Start("xdotool", "mousemove --sync " & s.X & " " & s.Y & " click 1").WaitForExit()
-        Dim tEnd As Date = Now.AddMilliseconds(300)
+        Pump(500)
+    End Sub
+
+    Private Sub Pump(ByVal iMilliseconds As Integer)
+        Dim tEnd As Date = Now.AddMilliseconds(iMilliseconds)
         Do While Now < tEnd
             Application.DoEvents()
             Threading.Thread.Sleep(10)
