@@ -51,6 +51,7 @@ Module Help_Import_Records
 
         strSQL = "SELECT Additives.id_additive, Additives.categ, Additives.Number, Additives.Name, Additives.group, Additives.animal, Additives.warning FROM Additives"
         rs = Get_DataSource(strSQL)
+        cn.Close()
         ' False overwrites d:\test.txt, so each export replaces the previous one.
         Dim objWriter2 As New System.IO.StreamWriter("d:\test.txt", False)
 
@@ -89,6 +90,7 @@ Module Help_Import_Records
 
         strSQL = "SELECT id, mg, sng_min, sng_max, az_min, az_max, st_min, st_max FROM ref_crema"
         rs = Get_DataSource(strSQL)
+        cn.Close()
         Dim objWriter2 As New System.IO.StreamWriter("d:\test.txt", False)
 
         For i = 0 To rs.Rows.Count - 1
@@ -125,6 +127,7 @@ Module Help_Import_Records
 
         strSQL = "SELECT range_id, mg, min_slng, max_slng, min_sugar, max_sugar, min_solid_total, max_solid_total FROM ms_soft"
         rs = Get_DataSource(strSQL)
+        cn.Close()
         Dim objWriter2 As New System.IO.StreamWriter("d:\test.txt", False)
 
         For i = 0 To rs.Rows.Count - 1
@@ -161,6 +164,7 @@ Module Help_Import_Records
 
         strSQL = "SELECT ingredient_id, ingredient_name, group_id, sugar, fat, slng, fat_from_milk, other_solid, humidity, solid_total, point_of_sweet, pac, specific_volume, unit_cost, lactose, protein, mineral_salt, alcohol, fibre, cholesterol, calorie, kjoule, fdr_pod, notice, last_update, user_code, last_user FROM ms_ingredient"
         rs = Get_DataSource(strSQL)
+        cn.Close()
         Dim objWriter2 As New System.IO.StreamWriter("d:\test.txt", False)
 
         For i = 0 To rs.Rows.Count - 1
@@ -199,6 +203,7 @@ Module Help_Import_Records
         ' written with 0 for both.
         strSQL = "SELECT recipe_name, recipe_group_id, total_qty, total_sugar, total_fat, total_slng, total_other_solid, total_solid_total, total_pac, 0 as total_fdr_pod, 0 as total_cost, notice, last_update, user_code, last_user FROM tr_recipe_h"
         rs = Get_DataSource(strSQL)
+        cn.Close()
 
         ' The recipe header and detail exports both write d:\test2.txt. Running one after the
         ' other overwrites the first file.
@@ -238,6 +243,7 @@ Module Help_Import_Records
 
         strSQL = "SELECT recipe_id, sequence, ingredient_id, qty, sugar, fat, slng, other_solid, solid_total, pac, unit_cost FROM tr_recipe_d"
         rs = Get_DataSource(strSQL)
+        cn.Close()
 
         Dim objWriter2 As New System.IO.StreamWriter("d:\test2.txt", False)
         For i = 0 To rs.Rows.Count - 1
