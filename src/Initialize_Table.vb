@@ -181,7 +181,7 @@ Partial Module Initialize_Table
         strSQL = "INSERT INTO ms_range (range_id, mg, min_slng, max_slng, min_sugar, max_sugar, min_solid_total, max_solid_total) VALUES (30, 16, 9.15, 10.45, 15.5, 17.2, 39.09, 41.91)"
         Execute_Non_Query(strSQL)
 
-        strSQL = "INSERT INTO ms_range (range_id, mg, min_slng, max_slng, min_sugar, max_sugar, min_solid_total, max_solid_total) VALUES (31, 16.5, 9.15, 10.45, 15.5, 17.2, 39.59, 44.41)"
+        strSQL = "INSERT INTO ms_range (range_id, mg, min_slng, max_slng, min_sugar, max_sugar, min_solid_total, max_solid_total) VALUES (31, 16.5, 9.15, 10.45, 15.5, 17.2, 39.59, 42.41)"
         Execute_Non_Query(strSQL)
 
         strSQL = "INSERT INTO ms_range (range_id, mg, min_slng, max_slng, min_sugar, max_sugar, min_solid_total, max_solid_total) VALUES (32, 17, 9.15, 10.45, 15.4, 17, 40.09, 42.91)"
@@ -224,7 +224,7 @@ Partial Module Initialize_Table
         ' The sugar bounds also sit lower for the same mg.
         Execute_Non_Query(strSQL)
 
-        strSQL = "INSERT INTO ms_range_soft (range_id, mg, min_slng, max_slng, min_sugar, max_sugar, min_solid_total, max_solid_total) VALUES (1, 2, 11.1, 13.4, 14.6, 16.9, 31.95, 33.05)"
+        strSQL = "INSERT INTO ms_range_soft (range_id, mg, min_slng, max_slng, min_sugar, max_sugar, min_solid_total, max_solid_total) VALUES (1, 2, 11.1, 13.4, 16.1, 17.9, 31.95, 33.05)"
         Execute_Non_Query(strSQL)
 
         strSQL = "INSERT INTO ms_range_soft (range_id, mg, min_slng, max_slng, min_sugar, max_sugar, min_solid_total, max_solid_total) VALUES (2, 2.5, 11.1, 13.4, 15.6, 17.8, 31.95, 33.05)"
@@ -311,7 +311,7 @@ Partial Module Initialize_Table
         strSQL = "INSERT INTO ms_range_soft (range_id, mg, min_slng, max_slng, min_sugar, max_sugar, min_solid_total, max_solid_total) VALUES (29, 16, 9.65, 11.45, 12.5, 14.2, 39.09, 39.91)"
         Execute_Non_Query(strSQL)
 
-        strSQL = "INSERT INTO ms_range_soft (range_id, mg, min_slng, max_slng, min_sugar, max_sugar, min_solid_total, max_solid_total) VALUES (30, 16.5, 9.65, 11.45, 12.5, 14.2, 39.59, 42.41)"
+        strSQL = "INSERT INTO ms_range_soft (range_id, mg, min_slng, max_slng, min_sugar, max_sugar, min_solid_total, max_solid_total) VALUES (30, 16.5, 9.65, 11.45, 12.5, 14.2, 39.59, 40.41)"
         Execute_Non_Query(strSQL)
 
         strSQL = "INSERT INTO ms_range_soft (range_id, mg, min_slng, max_slng, min_sugar, max_sugar, min_solid_total, max_solid_total) VALUES (31, 17, 9.65, 11.45, 12.4, 14, 40.09, 40.91)"
