@@ -574,7 +574,7 @@ Public Class Stampe1
                  "(tr_recipe_h.total_slng /2)) * 4.5) as kcal_glucydes, (((tr_recipe_h.total_slng / 2))) as kcal_protein, " &
                  "(tr_recipe_h.total_fat * 9) as kcal_fat, tr_recipe_h.notice, tr_recipe_d.ingredient_id, " &
                  "ms_ingredient.ingredient_name, tr_recipe_d.qty, ((tr_recipe_d.qty / tr_recipe_h.total_qty) * tr_recipe_h.recalculate) as recalculate_qty, " &
-                 "ms_ingredient.unit_cost, (ms_ingredient.unit_cost * tr_recipe_d.qty) as cost_amount, tr_recipe_d.sequence " &
+                 "ms_ingredient.unit_cost, (ms_ingredient.unit_cost * tr_recipe_d.qty / 1000) as cost_amount, tr_recipe_d.sequence " &
                  "FROM tr_recipe_h INNER JOIN tr_recipe_d ON tr_recipe_h.recipe_id = tr_recipe_d.recipe_id " &
                  "INNER JOIN ms_ingredient ON ms_ingredient.ingredient_id = tr_recipe_d.ingredient_id " &
                  "ORDER BY tr_recipe_h.recipe_name, tr_recipe_d.sequence"

@@ -88,7 +88,7 @@ Public Class ReportTests
         Assert.Contains("67.1141", Texts(x))    ' the milk of Base Bianca, in percent
         x = Report_Of(Sub() f.ToolStripButton6.PerformClick())
         Assert.Contains("Saccarosio", Texts(x))
-        Assert.Contains("264.0000", Texts(x))   ' unit cost times qty, as the query gives it: 1.20 * 220
+        Assert.Contains("0.2640", Texts(x))     ' unit cost per kg times qty in grams: 1.20 * 220 / 1000
     End Sub
 
     <Fact>
