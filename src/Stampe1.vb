@@ -365,14 +365,14 @@ Public Class Stampe1
         End If
     End Sub
     ''' <summary>
-    ''' Prefix match: typing Van gives LIKE 'Van%'. Quotes are doubled, so a name containing an
+    ''' Prefix match: typing Van gives LIKE N'Van%'. Quotes are doubled, so a name containing an
     ''' apostrophe stays one literal, but % and _ typed by the user still act as wildcards. This
     ''' replaces any group filter, and a combo change replaces this one, so only the last one
     ''' applies.
     ''' </summary>
     Private Sub txtName_TextChanged(sender As Object, e As EventArgs) Handles txtName.TextChanged
         '--
-        strFilter = " WHERE recipe_name LIKE '" & Replace(txtName.Text, "'", "''") & "%'"
+        strFilter = " WHERE recipe_name LIKE N'" & Replace(txtName.Text, "'", "''") & "%'"
         Call Fill_Grid()
     End Sub
     ''' <summary>

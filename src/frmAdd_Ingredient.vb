@@ -115,7 +115,7 @@ Public Class frmAdd_Ingredient
     Private Sub TextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox1.TextChanged
         ' Doubling quotes keeps the text inside the LIKE literal. The trailing % matches names
         ' that start with the text, so empty text lists all. This replaces any group filter.
-        strFilter = " WHERE ingredient_name LIKE '" & Replace(TextBox1.Text, "'", "''") & "%'"
+        strFilter = " WHERE ingredient_name LIKE N'" & Replace(TextBox1.Text, "'", "''") & "%'"
         Fill_Grid()
     End Sub
 End Class

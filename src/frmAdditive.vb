@@ -69,7 +69,7 @@ Public Class frmAdditive
     End Sub
     Private Sub txtName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtName.TextChanged
         'Create the WHERE part of SQL Select String
-        strFilter = " WHERE additive_name LIKE '" & Replace(txtName.Text, "'", "''") & "%'"
+        strFilter = " WHERE additive_name LIKE N'" & Replace(txtName.Text, "'", "''") & "%'"
 
         'Fill the DataGridview with the collection of Database Details
         Fill_Grid()
