@@ -103,8 +103,17 @@ Partial Public Class frmRecipe_New
 
         rs = Get_DataSource(strSQL)
 
-        ' Header fields are read from the first row. The inner joins return no rows for a recipe
-        ' with no ingredient lines, and Rows(0) then throws.
+        ' The inner joins return no rows for a recipe with no ingredient lines, so the header is
+        ' then read on its own and no grid rows are added.
+        Dim bNo_Lines As Boolean = False
+        If rs.Rows.Count = 0 Then
+            bNo_Lines = True
+            strSQL = "SELECT recipe_id, recipe_name, recipe_group_id, recalculate, notice, last_update, user_code, last_user FROM tr_recipe_h "
+            strSQL = strSQL & "WHERE recipe_id=@p0"
+            rs = Get_DataSource_Param(strSQL, CLng(Val(strRecipe_ID)))
+        End If
+
+        ' Header fields are read from the first row.
         txtRecipe_Name.Text = rs.Rows(0)("recipe_name").ToString
 
         ' The stored group id is used directly as the combo index, so group ids must match the
@@ -122,10 +131,11 @@ Partial Public Class frmRecipe_New
         Dim n As Integer
 
         Grid.Rows.Clear()
+        Grid2.Rows.Clear()
 
         ' Each ingredient adds one row to Grid and one to Grid2, which keeps the two grids
         ' index-aligned. The order follows tr_recipe_d.sequence.
-        For n = 0 To rs.Rows.Count - 1
+        For n = 0 To If(bNo_Lines, -1, rs.Rows.Count - 1)
             Grid.Rows.Add()
             Grid("ingredient_id", n).Value = rs.Rows(n)("ingredient_id")
             Grid("ingredient_name", n).Value = rs.Rows(n)("ingredient_name")
@@ -169,11 +179,12 @@ Partial Public Class frmRecipe_New
 
     Private Sub btnDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         ' Grid and Grid2 hold one row per ingredient at the same index, so a deletion must remove
-        ' the same index from both. CurrentRow is Nothing when no row is current, and Index then
-        ' throws.
+        ' the same index from both. Nothing is removed when no row is current.
+        If Grid.CurrentRow Is Nothing Then Exit Sub
         Dim x As Integer = Grid.CurrentRow.Index
         Grid.Rows.RemoveAt(x)
         Grid2.Rows.RemoveAt(x)
+        Count_Total()
     End Sub
 
 End Class
