@@ -33,18 +33,29 @@ Partial Public Class frmRecipe_New
         ' rows.
         cTotal_Cost = 0
         cTotal_FDR_POD = 0
-        If Grid.RowCount = 0 Then Exit Sub
+        If Grid.RowCount = 0 Then
+            txtTotal_Qty.CurValue = 0
+            txtCost_per_KG.CurValue = 0
+            txtTotal_Percentage.CurValue = 0
+            txtTotal_Sugar.CurValue = 0
+            txtTotal_Fat.CurValue = 0
+            txtTotal_SLNG.CurValue = 0
+            txtTotal_Other_Solid.CurValue = 0
+            txtTotal_Solid_Total.CurValue = 0
+            txtTotal_PAC.CurValue = 0
+            Exit Sub
+        End If
 
         'qui conto Total Quantity
         For iRow = 0 To Grid.Rows.Count - 1
-            ' A total quantity of zero makes the Decimal divisions below throw.
+            ' A total quantity of zero gives a share and cost per KG of zero below.
             cQty_Total = cQty_Total + CDec(Grid("qty", iRow).Value)
         Next
         txtTotal_Qty.CurValue = cQty_Total
 
         For iRow = 0 To Grid.Rows.Count - 1
             'conto il percentage
-            Grid("percentage", iRow).Value = CDec(Grid("qty", iRow).Value) / cQty_Total
+            Grid("percentage", iRow).Value = If(cQty_Total = 0, 0D, CDec(Grid("qty", iRow).Value) / cQty_Total)
             cPerc_Total = cPerc_Total + CDec(Grid("percentage", iRow).Value)
 
             sIngredient_Code = Grid("ingredient_id", iRow).Value.ToString
@@ -92,7 +103,7 @@ Partial Public Class frmRecipe_New
         Next
 
         ' The cost is scaled back per 1000 of quantity: a cost of 5.00 over 1250 gives 4.00.
-        txtCost_per_KG.CurValue = (cTotal_Cost / cQty_Total) * 1000
+        txtCost_per_KG.CurValue = If(cQty_Total = 0, 0D, (cTotal_Cost / cQty_Total) * 1000)
         txtTotal_Percentage.CurValue = cPerc_Total
         txtTotal_Sugar.CurValue = cSugar_Total
         txtTotal_Fat.CurValue = cFat_Total
@@ -354,6 +365,7 @@ Partial Public Class frmRecipe_New
 
         ' The duplicate-name checks run inside the same transaction as the writes.
         Begin_Transaction()
+        Try
 
         'verifico che non ci sia una ricetta con lo stesso codice
         If bEdit_Data = False Then
@@ -468,6 +480,10 @@ Partial Public Class frmRecipe_New
         rs = Nothing
 
         Commit_Transaction()
+        Catch
+            RollBack_Transaction()
+            Throw
+        End Try
         bSuccess = True
 
         ' Hands the saved id back to the recipe list.
@@ -499,10 +515,16 @@ err_handler:
 
     Private Sub btnSave_As_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave_As.Click
         ' An empty id and the insert path make the whole-table duplicate check apply, so Save As
-        ' needs a new name. On failure the form stays in insert mode.
+        ' needs a new name. On failure the form goes back to the recipe it had open.
+        Dim strPrev_ID As String = strRecipe_ID
+        Dim bPrev_Edit As Boolean = bEdit_Data
         strRecipe_ID = ""
         bEdit_Data = False
-        If Save_Data() = False Then Exit Sub
+        If Save_Data() = False Then
+            strRecipe_ID = strPrev_ID
+            bEdit_Data = bPrev_Edit
+            Exit Sub
+        End If
 
         bEdit_Data = True
 
