@@ -1311,7 +1311,7 @@ Partial Class frmRecipe_New
         Me.txtNotice.Name = "txtNotice"
         Me.txtNotice.Size = New System.Drawing.Size(242, 33)
         Me.txtNotice.TabIndex = 6
-        Me.txtNotice.Text = "a" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "b"
+        Me.txtNotice.Text = ""
         '
         'cboRecipe_Group
         '
