@@ -75,7 +75,8 @@ Public Class frmRecipe_Soft_New
 
     ''' <summary>
     ''' Each joined row repeats the header columns, so row 0 supplies the header. Ordering by
-    ''' sequence restores the grid order Save_Data wrote.
+    ''' sequence restores the grid order Save_Data wrote. A recipe with no ingredient lines joins
+    ''' to no rows, so its header is then read on its own and no grid rows are added.
     ''' </summary>
     Public Sub Load_data()
         strSQL = "SELECT tr_recipe_soft_h.recipe_id, tr_recipe_soft_h.recipe_name, tr_recipe_soft_h.recipe_group_id, " & _
@@ -87,6 +88,13 @@ Public Class frmRecipe_Soft_New
                  "WHERE tr_recipe_soft_h.recipe_id=" & strRecipe_ID & " " & _
                  "ORDER BY tr_recipe_soft_d.sequence"
         rs = Get_DataSource(strSQL)
+        Dim bNo_Lines As Boolean = False
+        If rs.Rows.Count = 0 Then
+            bNo_Lines = True
+            strSQL = "SELECT recipe_id, recipe_name, recipe_group_id, total_qty, recalculate, notice, last_update, user_code, last_user " & _
+                     "FROM tr_recipe_soft_h WHERE recipe_id=@p0"
+            rs = Get_DataSource_Param(strSQL, CLng(strRecipe_ID))
+        End If
         txtRecipe_Name.Text = rs.Rows(0).Item("recipe_name").ToString
         ' recipe_group_id is stored as the combo index, so the order of the combo items must stay
         ' fixed.
@@ -98,8 +106,9 @@ Public Class frmRecipe_Soft_New
         dPrev_Last_Update = CDate(rs.Rows(0).Item("last_update"))
 
         Grid.Rows.Clear()
+        Grid2.Rows.Clear()
         ' Both grids are filled in step so the row indexes match.
-        For i As Integer = 0 To rs.Rows.Count - 1
+        For i As Integer = 0 To If(bNo_Lines, -1, rs.Rows.Count - 1)
             Grid.Rows.Add()
             Grid.Item("ingredient_id", i).Value = rs.Rows(i).Item("ingredient_id")
             Grid.Item("ingredient_name", i).Value = rs.Rows(i).Item("ingredient_name")
@@ -137,14 +146,15 @@ Public Class frmRecipe_Soft_New
     End Sub
 
     ''' <summary>
-    ''' The same index is removed from both grids to keep them aligned. Totals refresh on the next
-    ''' Count_Total call.
+    ''' The same index is removed from both grids to keep them aligned, and the totals are
+    ''' recounted.
     ''' </summary>
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         If Grid.CurrentRow Is Nothing Then Exit Sub
         Dim iRow As Integer = Grid.CurrentRow.Index
         Grid.Rows.RemoveAt(iRow)
         Grid2.Rows.RemoveAt(iRow)
+        Count_Total()
     End Sub
 
     ''' <summary>
@@ -175,7 +185,11 @@ Public Class frmRecipe_Soft_New
         txtTotal_Qty.CurValue = cQty
 
         For E = 0 To Grid.Rows.Count - 1
-            Grid.Item("percentage", E).Value = CDec(Grid.Item("qty", E).Value) / cQty
+            If cQty <> 0 Then
+                Grid.Item("percentage", E).Value = CDec(Grid.Item("qty", E).Value) / cQty
+            Else
+                Grid.Item("percentage", E).Value = 0D
+            End If
             cPercentage = cPercentage + CDec(Grid.Item("percentage", E).Value)
 
             Dim strIngredient_Id As String = Grid.Item("ingredient_id", E).Value.ToString
@@ -415,6 +429,7 @@ Public Class frmRecipe_Soft_New
         End If
 
         Begin_Transaction()
+        Try
 
         Dim dr As DataRow
         If Not bEdit_Data Then
@@ -518,6 +533,10 @@ Public Class frmRecipe_Soft_New
 
         ' Commit happens only after both the header and the details are written.
         Commit_Transaction()
+        Catch
+            RollBack_Transaction()
+            Throw
+        End Try
 
         bSuccess = True
         ' Passes the saved id back to the soft recipe list.
@@ -543,9 +562,15 @@ Cancel_Save:
     Private Sub btnSave_As_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave_As.Click
         ' Clearing the id makes Save_Data insert a new header and run the new-recipe name check. A
         ' name already in use stops the save.
+        Dim strPrev_ID As String = strRecipe_ID
+        Dim bPrev_Edit As Boolean = bEdit_Data
         strRecipe_ID = ""
         bEdit_Data = False
-        If Not Save_Data() Then Exit Sub
+        If Not Save_Data() Then
+            strRecipe_ID = strPrev_ID
+            bEdit_Data = bPrev_Edit
+            Exit Sub
+        End If
         bEdit_Data = True
         Close()
     End Sub
