@@ -349,7 +349,7 @@ Public Class frmReportViewer
         nRpt = xRpt.DocumentElement.CreateNavigator
         'Create Style
         If nRpt.MoveToChild("stylesheet", "") = True Then
-            For i = 0 To arrStyle.Length - 1
+            For i = 0 To iNum_Style
                 sChild = "<style name=" & """" & arrStyle(i).Name & """" & _
                          " type=" & """" & arrStyle(i).Type & """" & _
                          " align=" & """" & arrStyle(i).Align & """" & _
@@ -709,6 +709,7 @@ Public Class frmReportViewer
                 Generate_Object(CurrentDetailTop)
             End If
             nRpt.AppendChild(sChild)
+            iRow += 1
 
             N.MoveToNextNamespace()
         End If
@@ -811,7 +812,9 @@ Public Class frmReportViewer
                                 If iscale = 1 Then
                                     img = Image.FromFile(N.Value)
                                 Else
-                                    img = Resize_Image(Image.FromFile(N.Value), iscale)
+                                    Using imgSource As Image = Image.FromFile(N.Value)
+                                        img = Resize_Image(imgSource, iscale)
+                                    End Using
                                 End If
                                 img.Save(mstream, System.Drawing.Imaging.ImageFormat.Jpeg)
                                 mstream.Close()
@@ -1090,10 +1093,10 @@ Public Class frmReportViewer
                     'Format Dapat Berasal Dari Field,Variabel,Ext_Var
                     sFormat = Get_Ext_Var(N.Value, "").ToString
                     If sFormat = "0" Then sFormat = N.Value 'Getvariable akan mengeluarkan hasil, longint Nilai 0 Yang Artinya Variabel Bersangkutan Diawali Huruf f Berarti dari Format
-                    sText += "f=" & Chr(34) & sFormat & Chr(34) & " "
+                    sText += "f=" & Chr(34) & Get_XML_Value("", sFormat) & Chr(34) & " "
                 Case "format_from_field"
                     sFormat = rs.Rows(iRow).Item(N.Value).ToString
-                    sText += "f=" & Chr(34) & sFormat & Chr(34) & " "
+                    sText += "f=" & Chr(34) & Get_XML_Value("", sFormat) & Chr(34) & " "
                 Case "text"
                     sResult = Get_XML_Value(sType, N.Value)
                     sText += "v=" & Chr(34) & sResult & Chr(34) & " "
@@ -1115,8 +1118,8 @@ Public Class frmReportViewer
                     sText += "v=" & Chr(34) & sResult & Chr(34) & " "
                 Case "ext_var"
                     sResult = CStr(Get_Ext_Var(N.Value, ""))
-                    ' Only & and < are escaped here.
-                    sText += "v=" & Chr(34) & Replace(Replace(sResult, "&", "&amp;"), "<", "&lt;") & Chr(34) & " "
+                    ' &, < and the double quote are escaped here.
+                    sText += "v=" & Chr(34) & Replace(Replace(Replace(sResult, "&", "&amp;"), "<", "&lt;"), Chr(34), "&quot;") & Chr(34) & " "
                 Case "formula"
                     Dim splitData As String() = Split(N.Value, ";")
 
@@ -1204,7 +1207,7 @@ Public Class frmReportViewer
                 Case "forecolor"
                     Dim data As String() = Split(N.Value, ",")
 
-                    If data.Length = 1 Then
+                    If data.Length <> 2 Then
                         sValue_From_Saved_Class = N.Value
                     Else
                         sValue_From_Saved_Class = rs.Rows(iRow).Item(data(1)).ToString
@@ -1215,7 +1218,7 @@ Public Class frmReportViewer
                     Dim data As String()
                     data = Split(Get_XML_Value(sType, Get_Variable_Value(N.Value).ToString), ",")
                     If data.Length = 1 Then
-                        sValue_From_Saved_Class = N.Value
+                        sValue_From_Saved_Class = data(0)
                     Else
                         sValue_From_Saved_Class = data(0) & "," & data(1) & "," & data(2) & "," & data(3)
                     End If
@@ -1224,7 +1227,7 @@ Public Class frmReportViewer
                 Case "backcolor"
                     Dim data As String() = Split(N.Value, ",")
 
-                    If data.Length = 1 Then
+                    If data.Length <> 2 Then
                         sValue_From_Saved_Class = N.Value
                     Else
                         sValue_From_Saved_Class = rs.Rows(iRow).Item(data(1)).ToString
@@ -1237,7 +1240,7 @@ Public Class frmReportViewer
                     data = Split(Get_XML_Value(sType, Get_Variable_Value(N.Value).ToString), ",")
 
                     If data.Length = 1 Then
-                        sValue_From_Saved_Class = N.Value
+                        sValue_From_Saved_Class = data(0)
                     Else
                         sValue_From_Saved_Class = data(0) & "," & data(1) & "," & data(2) & "," & data(3)
                     End If
@@ -1260,6 +1263,7 @@ Public Class frmReportViewer
                     ' Style flags combine into a FontStyle: Bold 1, Italic 2, Underline 4, so bold
                     ' italic is 3.
                     Dim FontStyle As FontStyle = CType(bBold Or bItalic Or bUnderline, FontStyle)
+                    PrintFont.Dispose()
                     PrintFont = New Font(sFont_Name, CSng(iFont_Size), FontStyle, GraphicsUnit.Point)
 
                     If sFormat = "" Then
@@ -1317,6 +1321,7 @@ Public Class frmReportViewer
                     sText += "bb=" & Chr(34) & sValue_From_Saved_Class & Chr(34) & " "
             End Select
         Loop While N.MoveToNextAttribute
+        PrintFont.Dispose()
         sText += "/>"
 
         sChild += sText
@@ -1987,7 +1992,9 @@ Public Class frmReportViewer
                         Loop While .MoveToNextAttribute
                         .MoveToParent()
 
-                        e.Graphics.DrawRectangle(New Pen(c, thickness_rectangle), CInt(xy(0)) - PrinterLeftMargin, CInt(xy(1)) - PrinterTopMargin, ObjWidth, ObjHeight)
+                        Using rPen As New Pen(c, thickness_rectangle)
+                            e.Graphics.DrawRectangle(rPen, CInt(xy(0)) - PrinterLeftMargin, CInt(xy(1)) - PrinterTopMargin, ObjWidth, ObjHeight)
+                        End Using
                     Case "rr"
                         .MoveToFirstAttribute()
 
@@ -2011,7 +2018,9 @@ Public Class frmReportViewer
                         Loop While .MoveToNextAttribute
                         .MoveToParent()
 
-                        Print_RoundRectangle(e, New Pen(c, thickness_rectangle), CInt(xy(0)) - PrinterLeftMargin, CInt(xy(1)) - PrinterTopMargin, ObjWidth, ObjHeight, radius)
+                        Using rPen As New Pen(c, thickness_rectangle)
+                            Print_RoundRectangle(e, rPen, CInt(xy(0)) - PrinterLeftMargin, CInt(xy(1)) - PrinterTopMargin, ObjWidth, ObjHeight, radius)
+                        End Using
 
                     Case "i"
                         .MoveToFirstAttribute()
@@ -2026,7 +2035,6 @@ Public Class frmReportViewer
                                         data = Convert.FromBase64String(.Value)
                                         mstream = New MemoryStream(data)
                                         img = Image.FromStream(mstream)
-                                        mstream.Dispose()
 
                                         ObjWidth = img.Width
                                         ObjHeight = img.Height
@@ -2048,6 +2056,11 @@ Public Class frmReportViewer
                         If ObjHeight > 0 And ObjWidth > 0 And img IsNot Nothing Then
 
                             e.Graphics.DrawImage(img, CInt(xy(0)) - PrinterLeftMargin, CInt(xy(1)) - PrinterTopMargin, ObjWidth, ObjHeight)
+                        End If
+                        If img IsNot Nothing Then
+                            img.Dispose()
+                            img = Nothing
+                            mstream.Dispose()
                         End If
                         .MoveToParent()
 
@@ -2247,6 +2260,7 @@ Public Class frmReportViewer
                         y = .ValueAsInt - PrinterTopMargin
                     Case "h"
                         Dim FontStyle As FontStyle = CType(bBold Or bItalic Or bUnderline, FontStyle)
+                        PrintFont.Dispose()
                         PrintFont = New Font(sFont_Name, CSng(iFont_Size), FontStyle, GraphicsUnit.Point)
                         ObjHeight = .ValueAsInt
                     Case "boc"
@@ -2305,7 +2319,9 @@ Public Class frmReportViewer
         'Gambar Background Color Dulu
         If cBack_Color <> Color.White Then
             ' A white background is not filled, so anything drawn underneath stays visible.
-            e.Graphics.FillRectangle(New SolidBrush(cBack_Color), x1, y1, ObjWidth, ObjHeight)
+            Using bgBrush As New SolidBrush(cBack_Color)
+                e.Graphics.FillRectangle(bgBrush, x1, y1, ObjWidth, ObjHeight)
+            End Using
         End If
         'Kalu Sresult Berupa String Kosong, DrawString Menyebabkan Aplication Error
         If sResult <> "" Then
@@ -2313,8 +2329,9 @@ Public Class frmReportViewer
             Dim r As New RectangleF(x1, y1, ObjWidth, ObjHeight)
             e.Graphics.DrawString(sResult, PrintFont, br, r, strFormat)
             r = Nothing
-            br = Nothing
+            br.Dispose()
         End If
+        PrintFont.Dispose()
         ' Undoes the rotation so later objects on the page draw unrotated.
         e.Graphics.RotateTransform(-iRotate)      'Rotate Kembali Gambar
     End Function
@@ -2330,7 +2347,7 @@ Public Class frmReportViewer
             'CONTOH_XDF >> 10 14 0 6 0:solid;1:dash;2:dot;3:dashdot
             cPen.DashStyle = CType(LineStyle, System.Drawing.Drawing2D.DashStyle)
             e.Graphics.DrawLine(cPen, x1, y1, x2, y2)
-            cPen = Nothing
+            cPen.Dispose()
         End If
     End Sub
 
