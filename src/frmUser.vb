@@ -20,6 +20,7 @@ Public Class frmUser
     End Sub
 
     Private Sub Ubah()
+        If Me.Grid.CurrentRow Is Nothing Or Not Me.bEdit Then Exit Sub
 
         frmUser_New.strUser_ID = Me.Grid.Item("user_id", Me.Grid.CurrentRow.Index).Value.ToString
         frmUser_New.bEdit_Data = True
