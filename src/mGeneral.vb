@@ -25,8 +25,12 @@ Module mGeneral
             iPage_Size = rs.Rows(0).Item("page_size")
             bSecurity = rs.Rows(0).Item("security_active")
             sCompany_Name = rs.Rows(0).Item("company_name").ToString
-            Dim b() As Byte = rs.Rows(0)!logo
-            sLogo = Convert.ToBase64String(b)
+            If IsDBNull(rs.Rows(0)!logo) Then
+                sLogo = ""
+            Else
+                Dim b() As Byte = rs.Rows(0)!logo
+                sLogo = Convert.ToBase64String(b)
+            End If
         End If
 
         ' These formats are set even when no settings row exists.
