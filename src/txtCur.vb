@@ -5,7 +5,7 @@ Public Class txtCur
     Friend Event TextValidated()
     Public Event KeyPress(ByVal KeyChar As Char)
 
-    Private sFormat As String
+    Private sFormat As String = "#,##0"
     Private cValue As Decimal
     Private iMaxLength As Byte
     Dim bBegin_Edit As Boolean = False
@@ -40,7 +40,7 @@ Public Class txtCur
         Else
             If KeyAscii <> 8 Then 'key=Backspace
                 'Code Max Length
-                sCurValue = CStr(cValue)
+                sCurValue = Text1.Text
                 If Len(sCurValue) >= iMaxLength And iMaxLength <> 0 Then
                     e.KeyChar = Chr(0)
                 Else
@@ -138,8 +138,12 @@ Public Class txtCur
             If Trim(Text1.Text) = "" Then
                 cValue = CDec(0)
             Else
-                ' CDec parses with the current culture and throws on text that is not a number.
-                cValue = CDec(Text1.Text)
+                ' CDec parses with the current culture; text that is not a number gives 0.
+                Try
+                    cValue = CDec(Text1.Text)
+                Catch ex As InvalidCastException
+                    cValue = CDec(0)
+                End Try
             End If
             CurValue = cValue
             Text1.Text = Format(cValue, sFormat)
@@ -154,8 +158,8 @@ Public Class txtCur
         Dim sKoma As String
 
         sKoma = GetKoma()
-        ' No group separators and at most four decimals, so 1234.5 shows as "1234.5" for editing.
-        CurVal = Format(cValue, "###0.####")
+        ' No group separators and every stored decimal, so 1234.5 shows as "1234.5" for editing.
+        CurVal = Format(cValue, "###0.############################")
         arrCur = Split(CurVal, sKoma)
 
         If UBound(arrCur) = 0 Then
