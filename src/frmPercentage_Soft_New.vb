@@ -78,6 +78,7 @@ Public Class frmPercentage_Soft_New
       Dim dr As DataRow
 
       Begin_Transaction()
+      Try
       Refresh_Schema()
 
       strSQL = "SELECT range2_id, min_pac, max_pac, min_fat, max_fat FROM ms_range_soft2"
@@ -142,6 +143,10 @@ Public Class frmPercentage_Soft_New
       Update_DataTable(rs)
       rs = Nothing
       Commit_Transaction()
+      Catch
+         RollBack_Transaction()
+         Throw
+      End Try
 
       'set success
         bSuccess = True
