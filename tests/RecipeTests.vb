@@ -115,6 +115,8 @@ Public Class RecipeTests
                                          Click(a.btnAdd_to_Recipe)
                                      End Sub)
                           r.btnAdd_Ingredient.PerformClick()
+                          Type_In_Cell(r.Grid, "qty", 0, "0")
+                          seen("zero") = r.txtTotal_Qty.CurValue.ToString("0") & " " & r.txtCost_per_KG.CurValue.ToString("0.00")
                           Type_In_Cell(r.Grid, "qty", 0, "300")
                           r.txtRecipe_Name.Text = "Sciroppo"
                           r.btnSave_Add_New.PerformClick()
@@ -123,9 +125,39 @@ Public Class RecipeTests
                       End Sub)
         f.TambahBaruToolStripMenuItem.PerformClick()
         Assert.Equal("3", seen("group"))
+        Assert.Equal("0 0.00", seen("zero"))
         Assert.Equal("0", seen("cleared"))
         Assert.Equal({"818:300"}, Stored_Lines("tr_recipe", "Sciroppo"))
         Assert.Equal(3, f.Grid.RowCount)
+    End Sub
+
+    <Fact>
+    Public Sub A_Recipe_Saved_Without_Lines_Opens_Again_With_No_Lines_And_No_Note()
+        Dim f = Open_Recipes()
+        Run_In_Recipe(Sub(r)
+                          r.txtRecipe_Name.Text = "Vuota"
+                          r.btnSave.PerformClick()
+                      End Sub)
+        f.TambahBaruToolStripMenuItem.PerformClick()
+        Dim seen As String = Nothing
+        Open_Recipe(f, "Vuota", Sub(r)
+                                    seen = r.txtRecipe_Name.Text & "|" & r.Grid.RowCount & "|" & r.txtNotice.Text
+                                    r.btnCancel.PerformClick()
+                                End Sub)
+        Assert.Equal("Vuota|0|", seen)
+    End Sub
+
+    <Fact>
+    Public Sub After_A_Refused_Save_As_Save_Stores_The_Open_Recipe()
+        Dim f = Open_Recipes()
+        Open_Recipe(f, "Base Bianca", Sub(r)
+                                          r.txtRecipe_Name.Text = "Cioccolato"
+                                          Answer_MsgBox(DialogResult.OK)
+                                          r.btnSave_As.PerformClick()
+                                          r.txtRecipe_Name.Text = "Base Bianca Light"
+                                          r.btnSave.PerformClick()
+                                      End Sub)
+        Assert.Equal({"Base Bianca Light", "Cioccolato"}, Rows("SELECT recipe_name FROM tr_recipe_h ORDER BY recipe_id").Cast(Of DataRow).Select(Function(h) h(0).ToString).ToArray)
     End Sub
 
     <Fact>
@@ -181,6 +213,26 @@ Public Class RecipeTests
         Assert.Equal(seen("recounted"), CDec(Rows("SELECT total_qty FROM tr_recipe_soft_h WHERE recipe_name = 'Yogurt Soft 2'")(0)(0)).ToString("0"))
         Assert.Equal(2, f.Grid.RowCount)
         Assert.Equal("Yogurt Soft 2", f.Grid("recipe_name", f.Grid.CurrentRow.Index).Value)
+    End Sub
+
+    <Fact>
+    Public Sub Soft_Recipe_Recounts_When_A_Line_Is_Deleted_And_Saves_The_New_Totals()
+        Dim f As frmRecipe_Soft = Forms.frmRecipe_Soft
+        f.bAdd = True : f.bEdit = True
+        f.Show()
+        Dim seen As String = Nothing
+        When_Ready(Function() Forms.frmRecipe_Soft_New.Visible,
+                   Sub()
+                       Dim r = Forms.frmRecipe_Soft_New
+                       r.Grid.CurrentCell = r.Grid("qty", 0)
+                       r.btnDelete.PerformClick()
+                       seen = r.txtTotal_Qty.CurValue.ToString("0")
+                       r.btnSave.PerformClick()
+                   End Sub)
+        f.Grid.Focus()
+        f.btnEdit.PerformClick()
+        Dim h = Rows("SELECT h.total_qty, SUM(d.qty) FROM tr_recipe_soft_h h INNER JOIN tr_recipe_soft_d d ON h.recipe_id = d.recipe_id GROUP BY h.total_qty")(0)
+        Assert.Equal({seen, seen}, {CDec(h(0)).ToString("0"), CDec(h(1)).ToString("0")})
     End Sub
 
 End Class
