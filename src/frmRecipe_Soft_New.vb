@@ -591,16 +591,15 @@ Cancel_Save:
         txtNotice.Text = ""
         txtRecipe_Name.Focus()
 
-        Dim Zero As Decimal = 0
-        txtTotal_Qty.CurValue = Zero
-        txtTotal_Sugar.CurValue = Zero
-        txtTotal_Fat.CurValue = Zero
-        txtTotal_SLNG.CurValue = Zero
-        txtTotal_Other_Solid.CurValue = Zero
-        txtTotal_Solid_Total.CurValue = Zero
-        txtTotal_PAC.CurValue = Zero
+        txtTotal_Qty.CurValue = 0
+        txtTotal_Sugar.CurValue = 0
+        txtTotal_Fat.CurValue = 0
+        txtTotal_SLNG.CurValue = 0
+        txtTotal_Other_Solid.CurValue = 0
+        txtTotal_Solid_Total.CurValue = 0
+        txtTotal_PAC.CurValue = 0
         txtTotal_Recalculate.CurValue = txtRecalculate.CurValue
-        txtCost_per_KG.CurValue = Zero
+        txtCost_per_KG.CurValue = 0
 
         lblTotal_Sugar.Text = ""
         lblTotal_Fat.Text = ""

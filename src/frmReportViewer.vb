@@ -782,7 +782,7 @@ Public Class frmReportViewer
             Select Case N.Name
                 Case "expression"
                     ' Expressions write to report variables and emit nothing.
-                    Read_Expression(CStr(N.GetAttribute("do", "")))
+                    Read_Expression(N.GetAttribute("do", ""))
                 Case "image"
                     iscale = 1
                     sChild += "<i "
@@ -2102,10 +2102,10 @@ Public Class frmReportViewer
         cBack_Color = Color.White
         cBorder_Color = Color.Black
         ' -1 means no border on that side.
-        Dim BorderTop As Short = CType(-1, Short)
-        Dim BorderBottom As Short = CType(-1, Short)
-        Dim BorderLeft As Short = CType(-1, Short)
-        Dim BorderRight As Short = CType(-1, Short)
+        Dim BorderTop As Short = -1
+        Dim BorderBottom As Short = -1
+        Dim BorderLeft As Short = -1
+        Dim BorderRight As Short = -1
 
         Dim sFormat As String = ""
         Dim sType As String = ""

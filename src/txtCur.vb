@@ -136,13 +136,13 @@ Public Class txtCur
         If bBegin_Edit = True Then
             bBegin_Edit = False
             If Trim(Text1.Text) = "" Then
-                cValue = CDec(0)
+                cValue = 0
             Else
                 ' CDec parses with the current culture; text that is not a number gives 0.
                 Try
                     cValue = CDec(Text1.Text)
                 Catch ex As InvalidCastException
-                    cValue = CDec(0)
+                    cValue = 0
                 End Try
             End If
             CurValue = cValue
@@ -168,7 +168,7 @@ Public Class txtCur
             j = Len(arrCur(1))
             ' CDec drops leading zeros of the fraction and PadLeft restores them: "05" becomes 5,
             ' then "05" again with j = 2.
-            sPem = CType(arrCur(0) & sKoma & System.Math.Round(CDec(arrCur(1)), j).ToString.PadLeft(j, "0"c), String)
+            sPem = arrCur(0) & sKoma & System.Math.Round(CDec(arrCur(1)), j).ToString.PadLeft(j, "0"c)
             Delete_Thousand = sPem
         End If
     End Function
