@@ -28,12 +28,12 @@ Partial Class Stampe1
         Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle6 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle7 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Me.ToolStripButton4 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton3 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton6 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton5 = New System.Windows.Forms.ToolStripButton()
+        Me.btnPrint_Selected = New System.Windows.Forms.ToolStripButton()
+        Me.btnPrint_All_Base_Latte = New System.Windows.Forms.ToolStripButton()
+        Me.btnPrint_All_Base_Acqua = New System.Windows.Forms.ToolStripButton()
+        Me.btnPrint_All_Recipe_Ingredients = New System.Windows.Forms.ToolStripButton()
+        Me.btnPrint_All_Recipe_2_Column = New System.Windows.Forms.ToolStripButton()
+        Me.btnPrint_Label = New System.Windows.Forms.ToolStripButton()
         Me.btnExit = New System.Windows.Forms.ToolStripButton()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TambahBaruToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -82,73 +82,73 @@ Partial Class Stampe1
         ToolStrip1.GripMargin = New System.Windows.Forms.Padding(0)
         ToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         ToolStrip1.ImageScalingSize = New System.Drawing.Size(40, 40)
-        ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton4, Me.ToolStripButton2, Me.ToolStripButton1, Me.ToolStripButton3, Me.ToolStripButton6, Me.ToolStripButton5, Me.btnExit})
+        ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnPrint_Selected, Me.btnPrint_All_Base_Latte, Me.btnPrint_All_Base_Acqua, Me.btnPrint_All_Recipe_Ingredients, Me.btnPrint_All_Recipe_2_Column, Me.btnPrint_Label, Me.btnExit})
         ToolStrip1.Location = New System.Drawing.Point(0, 24)
         ToolStrip1.Name = "ToolStrip1"
         ToolStrip1.Padding = New System.Windows.Forms.Padding(0)
         ToolStrip1.Size = New System.Drawing.Size(694, 75)
         ToolStrip1.TabIndex = 3
         '
-        'ToolStripButton4
+        'btnPrint_Selected
         '
-        Me.ToolStripButton4.Image = CType(resources.GetObject("ToolStripButton4.Image"), System.Drawing.Image)
-        Me.ToolStripButton4.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton4.Margin = New System.Windows.Forms.Padding(0, 1, 2, 2)
-        Me.ToolStripButton4.Name = "ToolStripButton4"
-        Me.ToolStripButton4.Size = New System.Drawing.Size(98, 72)
-        Me.ToolStripButton4.Tag = ""
-        Me.ToolStripButton4.Text = "Selected Recipes"
-        Me.ToolStripButton4.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.btnPrint_Selected.Image = CType(resources.GetObject("btnPrint_Selected.Image"), System.Drawing.Image)
+        Me.btnPrint_Selected.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnPrint_Selected.Margin = New System.Windows.Forms.Padding(0, 1, 2, 2)
+        Me.btnPrint_Selected.Name = "btnPrint_Selected"
+        Me.btnPrint_Selected.Size = New System.Drawing.Size(98, 72)
+        Me.btnPrint_Selected.Tag = ""
+        Me.btnPrint_Selected.Text = "Selected Recipes"
+        Me.btnPrint_Selected.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         '
-        'ToolStripButton2
+        'btnPrint_All_Base_Latte
         '
-        Me.ToolStripButton2.Image = CType(resources.GetObject("ToolStripButton2.Image"), System.Drawing.Image)
-        Me.ToolStripButton2.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton2.Margin = New System.Windows.Forms.Padding(-2, 1, 2, 2)
-        Me.ToolStripButton2.Name = "ToolStripButton2"
-        Me.ToolStripButton2.Size = New System.Drawing.Size(107, 72)
-        Me.ToolStripButton2.Text = "Milk  Base Recipes"
-        Me.ToolStripButton2.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.btnPrint_All_Base_Latte.Image = CType(resources.GetObject("btnPrint_All_Base_Latte.Image"), System.Drawing.Image)
+        Me.btnPrint_All_Base_Latte.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnPrint_All_Base_Latte.Margin = New System.Windows.Forms.Padding(-2, 1, 2, 2)
+        Me.btnPrint_All_Base_Latte.Name = "btnPrint_All_Base_Latte"
+        Me.btnPrint_All_Base_Latte.Size = New System.Drawing.Size(107, 72)
+        Me.btnPrint_All_Base_Latte.Text = "Milk  Base Recipes"
+        Me.btnPrint_All_Base_Latte.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         '
-        'ToolStripButton1
+        'btnPrint_All_Base_Acqua
         '
-        Me.ToolStripButton1.Image = CType(resources.GetObject("ToolStripButton1.Image"), System.Drawing.Image)
-        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton1.Margin = New System.Windows.Forms.Padding(-2, 1, 2, 2)
-        Me.ToolStripButton1.Name = "ToolStripButton1"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(112, 72)
-        Me.ToolStripButton1.Text = "Water Base Recipes"
-        Me.ToolStripButton1.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.btnPrint_All_Base_Acqua.Image = CType(resources.GetObject("btnPrint_All_Base_Acqua.Image"), System.Drawing.Image)
+        Me.btnPrint_All_Base_Acqua.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnPrint_All_Base_Acqua.Margin = New System.Windows.Forms.Padding(-2, 1, 2, 2)
+        Me.btnPrint_All_Base_Acqua.Name = "btnPrint_All_Base_Acqua"
+        Me.btnPrint_All_Base_Acqua.Size = New System.Drawing.Size(112, 72)
+        Me.btnPrint_All_Base_Acqua.Text = "Water Base Recipes"
+        Me.btnPrint_All_Base_Acqua.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         '
-        'ToolStripButton3
+        'btnPrint_All_Recipe_Ingredients
         '
-        Me.ToolStripButton3.Image = CType(resources.GetObject("ToolStripButton3.Image"), System.Drawing.Image)
-        Me.ToolStripButton3.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton3.Margin = New System.Windows.Forms.Padding(-2, 1, 2, 2)
-        Me.ToolStripButton3.Name = "ToolStripButton3"
-        Me.ToolStripButton3.Size = New System.Drawing.Size(113, 72)
-        Me.ToolStripButton3.Text = "Recipes Ingredients"
-        Me.ToolStripButton3.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.btnPrint_All_Recipe_Ingredients.Image = CType(resources.GetObject("btnPrint_All_Recipe_Ingredients.Image"), System.Drawing.Image)
+        Me.btnPrint_All_Recipe_Ingredients.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnPrint_All_Recipe_Ingredients.Margin = New System.Windows.Forms.Padding(-2, 1, 2, 2)
+        Me.btnPrint_All_Recipe_Ingredients.Name = "btnPrint_All_Recipe_Ingredients"
+        Me.btnPrint_All_Recipe_Ingredients.Size = New System.Drawing.Size(113, 72)
+        Me.btnPrint_All_Recipe_Ingredients.Text = "Recipes Ingredients"
+        Me.btnPrint_All_Recipe_Ingredients.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         '
-        'ToolStripButton6
+        'btnPrint_All_Recipe_2_Column
         '
-        Me.ToolStripButton6.Image = CType(resources.GetObject("ToolStripButton6.Image"), System.Drawing.Image)
-        Me.ToolStripButton6.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton6.Margin = New System.Windows.Forms.Padding(-2, 1, 2, 2)
-        Me.ToolStripButton6.Name = "ToolStripButton6"
-        Me.ToolStripButton6.Size = New System.Drawing.Size(115, 72)
-        Me.ToolStripButton6.Text = "Recipes in Columns"
-        Me.ToolStripButton6.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.btnPrint_All_Recipe_2_Column.Image = CType(resources.GetObject("btnPrint_All_Recipe_2_Column.Image"), System.Drawing.Image)
+        Me.btnPrint_All_Recipe_2_Column.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnPrint_All_Recipe_2_Column.Margin = New System.Windows.Forms.Padding(-2, 1, 2, 2)
+        Me.btnPrint_All_Recipe_2_Column.Name = "btnPrint_All_Recipe_2_Column"
+        Me.btnPrint_All_Recipe_2_Column.Size = New System.Drawing.Size(115, 72)
+        Me.btnPrint_All_Recipe_2_Column.Text = "Recipes in Columns"
+        Me.btnPrint_All_Recipe_2_Column.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         '
-        'ToolStripButton5
+        'btnPrint_Label
         '
-        Me.ToolStripButton5.Image = CType(resources.GetObject("ToolStripButton5.Image"), System.Drawing.Image)
-        Me.ToolStripButton5.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton5.Margin = New System.Windows.Forms.Padding(0, 1, 25, 2)
-        Me.ToolStripButton5.Name = "ToolStripButton5"
-        Me.ToolStripButton5.Size = New System.Drawing.Size(44, 72)
-        Me.ToolStripButton5.Text = "Labels"
-        Me.ToolStripButton5.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.btnPrint_Label.Image = CType(resources.GetObject("btnPrint_Label.Image"), System.Drawing.Image)
+        Me.btnPrint_Label.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnPrint_Label.Margin = New System.Windows.Forms.Padding(0, 1, 25, 2)
+        Me.btnPrint_Label.Name = "btnPrint_Label"
+        Me.btnPrint_Label.Size = New System.Drawing.Size(44, 72)
+        Me.btnPrint_Label.Text = "Labels"
+        Me.btnPrint_Label.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         '
         'btnExit
         '
@@ -539,12 +539,12 @@ Partial Class Stampe1
     Friend WithEvents mnuPrint_Label As ToolStripMenuItem
     Friend WithEvents MnuPrint_All_Base_Latte As ToolStripMenuItem
     Friend WithEvents MnuPrint_All_Base_Acqua As ToolStripMenuItem
-    Friend WithEvents ToolStripButton4 As ToolStripButton
-    Friend WithEvents ToolStripButton2 As ToolStripButton
-    Friend WithEvents ToolStripButton1 As ToolStripButton
-    Friend WithEvents ToolStripButton3 As ToolStripButton
-    Friend WithEvents ToolStripButton5 As ToolStripButton
-    Friend WithEvents ToolStripButton6 As ToolStripButton
+    Friend WithEvents btnPrint_Selected As ToolStripButton
+    Friend WithEvents btnPrint_All_Base_Latte As ToolStripButton
+    Friend WithEvents btnPrint_All_Base_Acqua As ToolStripButton
+    Friend WithEvents btnPrint_All_Recipe_Ingredients As ToolStripButton
+    Friend WithEvents btnPrint_Label As ToolStripButton
+    Friend WithEvents btnPrint_All_Recipe_2_Column As ToolStripButton
     Friend WithEvents recipe_id As DataGridViewTextBoxColumn
     Friend WithEvents recipe_name As DataGridViewTextBoxColumn
     Friend WithEvents recipe_group_id As DataGridViewTextBoxColumn

@@ -412,7 +412,7 @@ Public Class Stampe1
     ''' total_other_solid + total_slng / 2, and protein = total_slng / 2. For example, sugar 18,
     ''' other 2 and slng 10 give 25 and 5.
     ''' </summary>
-    Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
+    Private Sub btnPrint_Selected_Click(sender As Object, e As EventArgs) Handles btnPrint_Selected.Click
         Dim strSQL As String = ""
         Dim ReportName As String
         Dim lng As Byte
@@ -482,7 +482,7 @@ Public Class Stampe1
     ''' All Milk Base recipes, ordered by name and then sequence. Two recipes with the same name
     ''' have their lines interleaved.
     ''' </summary>
-    Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles ToolStripButton2.Click
+    Private Sub btnPrint_All_Base_Latte_Click(sender As Object, e As EventArgs) Handles btnPrint_All_Base_Latte.Click
         Dim strSQL As String, ReportName As String
         strSQL = "SELECT tr_recipe_h.recipe_id, tr_recipe_h.recipe_name, tr_recipe_h.recipe_group_id, 'Milk Base' as recipe_group_name, " &
                             "tr_recipe_h.total_qty, tr_recipe_h.total_pac, tr_recipe_h.total_cost, tr_recipe_h.recalculate, " &
@@ -516,7 +516,7 @@ Public Class Stampe1
     ''' <summary>
     ''' All Water Base recipes, with the same ordering by name and then sequence.
     ''' </summary>
-    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
+    Private Sub btnPrint_All_Base_Acqua_Click(sender As Object, e As EventArgs) Handles btnPrint_All_Base_Acqua.Click
         Dim strSQL As String, ReportName As String
         strSQL = "SELECT tr_recipe_h.recipe_id, tr_recipe_h.recipe_name, tr_recipe_h.recipe_group_id, 'Water Base' as recipe_group_name, " &
                             "tr_recipe_h.total_qty, tr_recipe_h.total_pac, tr_recipe_h.total_cost, tr_recipe_h.recalculate, " &
@@ -548,7 +548,7 @@ Public Class Stampe1
     ''' multiplies total_fat by 9, so 25 gives 112.5 and fat 8 gives 72. percentage_qty here is a
     ''' fraction (200 of 1000 gives 0.2), not the ×100 value used by the other queries.
     ''' </summary>
-    Private Sub ToolStripButton3_Click(sender As Object, e As EventArgs) Handles ToolStripButton3.Click
+    Private Sub btnPrint_All_Recipe_Ingredients_Click(sender As Object, e As EventArgs) Handles btnPrint_All_Recipe_Ingredients.Click
         Dim strSQL As String, ReportName As String
         strSQL = "SELECT tr_recipe_h.recipe_id, tr_recipe_h.recipe_name, tr_recipe_h.total_qty, tr_recipe_h.total_pac, " &
                  "tr_recipe_h.total_cost, tr_recipe_h.recalculate, ((tr_recipe_h.total_sugar + tr_recipe_h.total_other_solid + " &
@@ -567,7 +567,7 @@ Public Class Stampe1
     ''' <summary>
     ''' Every recipe for the two-column ingredient layout, ordered by name and then sequence.
     ''' </summary>
-    Private Sub ToolStripButton6_Click(sender As Object, e As EventArgs) Handles ToolStripButton6.Click
+    Private Sub btnPrint_All_Recipe_2_Column_Click(sender As Object, e As EventArgs) Handles btnPrint_All_Recipe_2_Column.Click
         Dim strSQL As String, ReportName As String
         strSQL = "SELECT tr_recipe_h.recipe_id, tr_recipe_h.recipe_name, tr_recipe_h.total_qty, tr_recipe_h.total_pac, " &
                  "tr_recipe_h.total_cost, tr_recipe_h.recalculate, ((tr_recipe_h.total_sugar + tr_recipe_h.total_other_solid + " &
@@ -587,7 +587,7 @@ Public Class Stampe1
     ''' <summary>
     ''' Opens the label dialog for the current row; no report is run from here.
     ''' </summary>
-    Private Sub ToolStripButton5_Click(sender As Object, e As EventArgs) Handles ToolStripButton5.Click
+    Private Sub btnPrint_Label_Click(sender As Object, e As EventArgs) Handles btnPrint_Label.Click
         '--
         If Grid.RowCount > 0 Then
             frmPrint_Label.strRecipe_ID = Grid.Item("recipe_id", Grid.CurrentRow.Index).Value.ToString

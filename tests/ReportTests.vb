@@ -56,7 +56,7 @@ Public Class ReportTests
     <Fact>
     Public Sub Recipe_Form_Shows_Lines_Totals_And_Limits_From_Menu_And_Toolbar()
         Dim f = Open_Recipes("Base Bianca")
-        For Each print As Action In {Sub() f.mnuPrint_Selected.PerformClick(), Sub() f.ToolStripButton4.PerformClick()}
+        For Each print As Action In {Sub() f.mnuPrint_Selected.PerformClick(), Sub() f.btnPrint_Selected.PerformClick()}
             Dim t = Texts(Report_Of(print))
             Assert.Contains("Base Bianca", t)
             Assert.Contains("Destrosio", t)
@@ -71,7 +71,7 @@ Public Class ReportTests
     <Fact>
     Public Sub Recipe_Ingredients_List_Each_Recipe_From_Menu_And_Toolbar()
         Dim f = Open_Recipes("Base Bianca")
-        For Each print As Action In {Sub() f.mnuPrint_All_Recipe_Ingredients.PerformClick(), Sub() f.ToolStripButton3.PerformClick()}
+        For Each print As Action In {Sub() f.mnuPrint_All_Recipe_Ingredients.PerformClick(), Sub() f.btnPrint_All_Recipe_Ingredients.PerformClick()}
             Dim t = Texts(Report_Of(print))
             Assert.Equal(1, t.Where(Function(s) s = "Cioccolato").Count)
             Assert.Contains("Cacao in Polvere 22-24", t)
@@ -86,7 +86,7 @@ Public Class ReportTests
         Dim x = Report_Of(Sub() f.mnuPrint_All_Recipe_2_Column.PerformClick())
         Assert.Contains("Cioccolato", Texts(x))
         Assert.Contains("67.1141", Texts(x))    ' the milk of Base Bianca, in percent
-        x = Report_Of(Sub() f.ToolStripButton6.PerformClick())
+        x = Report_Of(Sub() f.btnPrint_All_Recipe_2_Column.PerformClick())
         Assert.Contains("Saccarosio", Texts(x))
         Assert.Contains("0.2640", Texts(x))     ' unit cost per kg times qty in grams: 1.20 * 220 / 1000
     End Sub
