@@ -1118,8 +1118,8 @@ Public Class frmReportViewer
                     sText += "v=" & Chr(34) & sResult & Chr(34) & " "
                 Case "ext_var"
                     sResult = CStr(Get_Ext_Var(N.Value, ""))
-                    ' &, < and the double quote are escaped here.
-                    sText += "v=" & Chr(34) & Replace(Replace(Replace(sResult, "&", "&amp;"), "<", "&lt;"), Chr(34), "&quot;") & Chr(34) & " "
+                    ' Escaped as text: &, < and the double quote.
+                    sText += "v=" & Chr(34) & Get_XML_Value("", sResult) & Chr(34) & " "
                 Case "formula"
                     Dim splitData As String() = Split(N.Value, ";")
 
